@@ -1,0 +1,276 @@
+Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
+
+Partial Friend Class Aff
+    Inherits System.Windows.Forms.Form
+
+    Private Const SE_SIDM_BABYL_KUGLER2 As Integer = 10
+    Private Const SE_SIDM_BABYL_KUGLER3 As Integer = 11
+    Private Const SE_SIDM_BABYL_HUBER As Integer = 12
+    Private Const SE_SIDM_BABYL_ETPSC As Integer = 13
+    Private Const SE_SIDM_ALDEBARAN_15TAU As Integer = 14
+    Private Const SE_SIDM_B1950 As Integer = 20
+    Private Const SE_SIDM_USER As Integer = 255
+
+#Region "Code généré par le Concepteur Windows Form "
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+#End Region
+
+    ''' <summary>
+    ''' Hides the progression fields, then computes body and house-cusp positions, rulership tables,
+    ''' the summary and the degree texts. Ends by drawing the chart.
+    ''' </summary>
+    Private Sub mnuNatal_Click()
+        TextProg.Visible = False
+        TextProg1.Visible = False
+        TextProg2.Visible = False
+        TextProg3.Visible = False
+        TextProg4.Visible = False
+        Label22.Visible = False
+        Label23.Visible = False
+        Label24.Visible = False
+        Label25.Visible = False
+        Label26.Visible = False
+        Dim x, flg1, i As Object
+        Dim serr As String
+        Dim iplname As String
+        Dim ipl, seco, mm, hh, res, index As Object
+        Dim loc() As Double
+        Dim ascmc() As Double
+        Dim hcusps() As Double
+        Dim hsys, utc As Object
+        Dim jsd1 As String
+        Dim tim As Object
+        Dim GinA As Object
+        Dim sig1 As Object
+        Dim jul2latc As Object
+        Dim gjd2u As Object
+        Dim ddd As Object
+        Dim aaa As Object
+        Dim grej10 As Object
+        Dim gcal As Byte
+        Dim ckc As orient
+        Dim myName As VB6.FixedLengthString
+        ' Only elements 12 to 23 are hidden. Elements 0 to 11 stay visible for the twelve
+        ' positions that Recapitulation fills.
+        For i = SE_SIDM_BABYL_HUBER To 23
+            Label14(i).Visible = False
+        Next i
+        For i = SE_SIDM_BABYL_HUBER To 23
+            AffRecap(i).Visible = False
+        Next i
+        ' swe_calc writes six doubles. swe_houses_ex writes cusps into indices 1 to 12 and ten
+        ' values into ascmc, so these sizes must not shrink.
+        ReDim loc(0 To 6)
+        ReDim hcusps(0 To 13)
+        ReDim ascmc(0 To 10)
+        myName = New VB6.FixedLengthString(16)
+        gcal = AscW("g") 'use Greg.
+        ' Decimal hours, for example 14h30 gives 14.5.
+        tim = ihour + (imin / CDbl(60))
+        grej10 = Len(myName.Value)
+        tjd_ut = swe_julday(iyear, imonth, iday, tim, 1)
+        ' A nonzero result rejects an impossible date such as 30 February, and nothing else runs.
+        utc = swe_date_conversion(iyear, imonth, iday, tim, gcal, tjd_ut)
+        If utc <> 0 Then
+            MsgBox("Illegal Date")
+        Else
+            gjd2u = tjd_ut
+
+            ' Planets use gjd2u, while houses use this shifted tjd_ut. jsd1 shows "UT=" only when
+            ' the two differ.
+            tjd_ut = gjd2u - swe_deltat(gjd2u)
+
+            x = tjd_ut - 2415018.5
+            If x < 0 Then
+                x = x
+            End If
+
+            If tjd_ut = gjd2u Then
+                jsd1 = ""
+            Else
+                jsd1 = "  UT=" & VB6.Format(tjd_ut)
+            End If
+            i = 0
+            For ipl = 0 To SE_SIDM_BABYL_ETPSC
+                flg1 = 258
+                ' The native call writes into these buffers, so they must be allocated before it
+                ' runs.
+                serr = New String(vbNullChar, SE_SIDM_USER)
+                iplname = New String(vbNullChar, SE_SIDM_B1950)
+                res = swe_calc(gjd2u, ipl, flg1, loc(0), serr)
+                serr = set_strlen(serr)
+
+                swe_get_planet_name(ipl, iplname)
+
+                iplname = set_strlen(iplname)
+
+                iplname = Strings.Left(iplname, 10)
+
+                ' Bodies 10 and 12 are skipped, so the 14 bodies 0 to 13 fill slots 1 to 12 of
+                ' pospla and recap.
+                If ipl = SE_SIDM_BABYL_KUGLER2 Or ipl = SE_SIDM_BABYL_HUBER Then
+                Else
+                    i = i + 1
+                    ' Outdeg3 text is read by position: degrees in characters 1 to 3, minutes in 5
+                    ' to 6, seconds in 8 to 9.
+                    hh = Val(Strings.Left(Outdeg3(loc(0)), 3))
+                    mm = Val(Mid(Outdeg3(loc(0)), 5, 2))
+                    seco = Val(Mid(Outdeg3(loc(0)), 8, 2))
+                    ' so1 to so3 keep body 0 before rounding.
+                    If ipl = 0 Then : so1 = hh : so2 = mm : so3 = seco : End If
+                    ' Rounds to the minute, with exactly 30 seconds rounding down. For example,
+                    ' 359°59'45" becomes 360°00', which then wraps to 0°00'.
+                    If seco > 30 Then : mm = mm + 1 : End If
+                    If mm >= 60 Then : hh = hh + 1 : mm = mm - 60 : End If
+                    If hh >= 360 Then : hh = hh - 360 : End If
+                    index = 1
+                    pospla(i, 1) = hh + (mm / 60)
+                    ' Gives a sign index from 1 to 12 and the degree within that sign. For
+                    ' example, 75.5 gives index 3 and 15°30'.
+                    Do While hh >= 30
+                        hh = hh - 30
+                        index = index + 1
+                    Loop
+                    signretro = index
+
+                    ' The sign text sits at characters 3 to 5, which is where the lookups below
+                    ' read it.
+                    recap(i) = VB6.Format((hh), "00") & sign(index) & VB6.Format((mm), "00")
+                End If
+            Next ipl
+
+            res = swe_houses_ex(tjd_ut, flg1, lat, lon, 80, hcusps(0), ascmc(0))
+            For i = 1 To SE_SIDM_BABYL_HUBER
+                hh = Val(Strings.Left(Outdeg3(hcusps(i)), 3))
+                mm = Val(Mid(Outdeg3(hcusps(i)), 5, 2))
+                seco = Val(Mid(Outdeg3(hcusps(i)), 8, 2))
+
+                If seco > 30 Then : mm = mm + 1 : End If
+
+                If mm >= 60 Then : hh = hh + 1 : mm = mm - 60 : End If
+                If hh >= 360 Then : hh = hh - 360 : End If
+
+                index = 1
+                posmai(i, 1) = hh + mm / 60
+                Do While hh >= 30
+                    hh = hh - 30
+                    index = index + 1
+                Loop
+                recap1(i) = VB6.Format((hh), "00") & sign(index) & VB6.Format((mm), "00")
+                ' Holds the sign index of each cusp, which the rulership matching uses.
+                maitrisenl(i) = index
+            Next i
+
+            For i = 1 To SE_SIDM_BABYL_KUGLER2
+                For ipl = 1 To 4 'on remet à zéro les maitrenl
+                    maitrenl(i, ipl) = "0"
+                Next
+            Next
+            ' Records up to two houses whose cusp sign matches a body's sign. "0" means no match,
+            ' and any later match overwrites slot 2.
+            For i = 1 To SE_SIDM_BABYL_KUGLER2
+                For hsys = 1 To SE_SIDM_BABYL_HUBER
+                    ' Bodies 3 and 4 also match a second sign, stored in slots 3 and 4.
+                    If i = 3 Or i = 4 Then
+                        If plansign(i, 1) = maitrisenl(hsys) Then
+                            If maitrenl(i, 1) = "0" Then
+                                maitrenl(i, 1) = Trim(Str(hsys))
+                            Else
+                                maitrenl(i, 2) = Trim(Str(hsys))
+                            End If
+                        End If
+
+                        If plansign(i, 2) = maitrisenl(hsys) Then
+                            If maitrenl(i, 3) = "0" Then
+                                maitrenl(i, 3) = Trim(Str(hsys))
+                            Else
+                                maitrenl(i, 4) = Trim(Str(hsys))
+                            End If
+                        End If
+                    Else
+                        If plansign(i, 1) = maitrisenl(hsys) Then
+                            If maitrenl(i, 1) <> "0" Then
+                                maitrenl(i, 2) = Trim(Str(hsys))
+                            Else
+                                maitrenl(i, 1) = Trim(Str(hsys))
+                            End If
+                        End If
+
+                    End If
+                Next
+            Next
+            retrograde()
+            Call Recapitulation()
+            TextBox1.Text = "Planètes" & vbNewLine
+
+            For i = 1 To SE_SIDM_BABYL_HUBER
+                ddd = Strings.Left(recap(i), 2)
+                ' Drops a leading zero so "05" builds the key "5-3".
+                If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
+                aaa = Mid(recap(i), 3, 3)
+                ' If no sign matches, GinA keeps its previous value.
+                For hsys = 1 To SE_SIDM_BABYL_HUBER
+                    If aaa = sign(hsys) Then
+                        GinA = hsys
+                    End If
+                Next
+                sig1 = ddd & "-" & Trim(Str(GinA))
+                ' The file is reopened and scanned from the top for every entry. A key line is
+                ' followed by its text, and when no key matches nothing is added.
+                FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
+                Do While Not EOF(2)
+                    jul2latc = LineInput(2)
+                    If jul2latc = sig1 Then
+                        jul2latc = LineInput(2)
+                        TextBox1.Text = CStr(TextBox1.Text) & Str(i) & " " & ddd & "." & aaa & " = " & jul2latc & Chr(13) & Chr(10)
+                        Exit Do
+                    End If
+                Loop
+                FileClose(2)
+            Next i
+            TextBox1.Text = TextBox1.Text & "Maisons" & vbNewLine
+            For i = 1 To SE_SIDM_BABYL_HUBER
+                ddd = Strings.Left(recap1(i), 2)
+                If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
+                aaa = Mid(recap1(i), 3, 3)
+                For hsys = 1 To SE_SIDM_BABYL_HUBER
+                    If aaa = sign(hsys) Then
+                        GinA = hsys
+                    End If
+                Next
+                sig1 = ddd & "-" & Trim(Str(GinA))
+                FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
+                Do While Not EOF(2)
+                    jul2latc = LineInput(2)
+                    If jul2latc = sig1 Then
+                        jul2latc = LineInput(2)
+                        TextBox1.Text = CStr(TextBox1.Text) & Str(i) & " " & ddd & "." & aaa & "=" & jul2latc & Chr(13) & Chr(10)
+                        Exit Do
+                    End If
+                Loop
+                FileClose(2)
+            Next i
+            Call DessinCarte()
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shifts the 1-based recap arrays onto the 0-based label arrays.
+    ''' </summary>
+    Sub Recapitulation()
+        Dim x2 As Object
+        For x2 = 1 To SE_SIDM_BABYL_HUBER
+            'affichage texte
+
+            AffRecap(x2 - 1).Text = recap(x2)
+
+        Next
+        'affichage maison
+        For x2 = 1 To SE_SIDM_BABYL_HUBER
+            Label14(x2 - 1).Text = recap1(x2)
+        Next
+
+
+    End Sub
+End Class

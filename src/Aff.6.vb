@@ -1,0 +1,346 @@
+Imports System.Math
+Partial Friend Class Aff
+    Inherits System.Windows.Forms.Form
+
+    Public Sub recherchedatesprog()
+        ' Declared without types, so these are Object and the arithmetic is late-bound.
+        Dim i, m, n, o, p, r, s, t, u, e, b, c
+        ' Every hit below is appended, so the panels must be emptied first.
+        TextProg.Text = "" : TextProg1.Text = "" : TextProg2.Text = "" : TextProg3.Text = "" : TextProg4.Text = ""
+        For t = 1 To SE_SIDM_BABYL_HUBER
+            For s = 1 To SE_SIDM_BABYL_HUBER
+                ' Unwraps a forward planet whose end position passed 0°, e.g. start 350, end 20
+                ' becomes end 380. This writes into pospla itself, so every later section sees the
+                ' unwrapped end value.
+                If Strings.Right(recap2(t), 1) <> "r" Then
+                    If pospla(t, 3) < pospla(t, 2) Then
+                        pospla(t, 3) = pospla(t, 3) + 360
+                    End If
+                End If
+                ' Both bounds are strict, so a target exactly at the start or end position is not
+                ' listed, and the divisor below is always positive.
+                If pospla(t, 2) < pospla(s, 1) And pospla(t, 3) > pospla(s, 1) Then
+                    ' Linear interpolation across the year: i is days per degree of motion, m is
+                    ' degrees still to travel to the target. Example: start 10, end 40, natal 25
+                    ' gives i = 365/30 ≈ 12.17, m = 15, n ≈ 182.5 days after dp1.
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = pospla(s, 1) - pospla(t, 2)
+                    n = i * m
+                    q = 1
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                ' Each aspect is tried on both sides of the natal point and folded back into
+                ' 0–360. Opposition has a single check because +180 and -180 land on the same
+                ' degree.
+                o = pospla(s, 1) + 60 'aspect angle
+                If o > 360 Then
+                    o = o - 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    ' q selects the label in asp: 1 conjunction, 2 sextile (60°), 3 square (90°),
+                    ' 4 trine (120°), 5 opposition (180°).
+                    q = 2
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) - 60 'aspect angle
+                If o < 0 Then
+                    o = o + 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 2
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) + 90 'aspect angle
+                If o > 360 Then
+                    o = o - 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 3
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) - 90 'aspect angle
+                If o < 0 Then
+                    o = o + 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 3
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) + 120 'aspect angle
+                If o > 360 Then
+                    o = o - 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 4
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) - 120 'aspect angle
+                If o < 0 Then
+                    o = o + 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 4
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                o = pospla(s, 1) + 180 'aspect angle
+                If o > 360 Then
+                    o = o - 360
+                End If
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
+                    i = 365 / (pospla(t, 3) - pospla(t, 2))
+                    m = o - pospla(t, 2)
+                    n = i * m
+                    q = 5
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+
+                ' The forward brackets above need start < target < end, so a retrograde planet
+                ' whose end lies below its start only matches in this block, where the bounds and
+                ' subtraction are reversed.
+                If Strings.Right(recap2(t), 1) = "r" Then
+                    'retrograde planets do not expand, calculate backwards
+                    If pospla(t, 2) > pospla(s, 1) And pospla(t, 3) < pospla(s, 1) Then
+                        ' Example: start 50, end 30, natal 40 gives i = 365/20 = 18.25, m = 10, n
+                        ' = 182.5 days.
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - pospla(s, 1)
+                        n = i * m
+                        q = 1
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) + 60 'aspect angle
+                    If o > 360 Then
+                        o = o - 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 2
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) - 60 'aspect angle
+                    If o < 0 Then
+                        o = o + 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 2
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) + 90 'aspect angle
+                    If o > 360 Then
+                        o = o - 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 3
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) - 90 'aspect angle
+                    If o < 0 Then
+                        o = o + 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 3
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) + 120 'aspect angle
+                    If o > 360 Then
+                        o = o - 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 4
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) - 120 'aspect angle
+                    If o < 0 Then
+                        o = o + 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 4
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+
+                    o = pospla(s, 1) + 180 'aspect angle
+                    If o > 360 Then
+                        o = o - 360
+                    End If
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - o
+                        n = i * m
+                        q = 5
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg.Text = TextProg.Text + pla(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                    End If
+                End If
+            Next
+        Next
+
+        For t = 1 To SE_SIDM_BABYL_HUBER
+            For s = 1 To SE_SIDM_BABYL_HUBER
+                If Strings.Right(recap2(t), 1) <> "r" Then
+                    'no retrogrades
+                    n = pospla(t, 3)
+                    If n > 360 Then
+                        n = n - 360
+                    End If
+                    ' Moving planets against natal cusps; only conjunctions are listed here.
+                    If pospla(t, 2) < posmai(s, 1) And n > posmai(s, 1) Then
+                        i = 365 / (n - pospla(t, 2))
+                        m = posmai(s, 1) - pospla(t, 2)
+                        n = i * m
+                        q = 1
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        ' Str puts a leading space before a positive number, which separates the
+                        ' aspect label from the house number.
+                        TextProg1.Text = TextProg1.Text + pla(t) + asp(q) + Str(s) + " " + dp + vbCrLf
+                    End If
+                Else
+                    'retrogrades
+                    If pospla(t, 3) < posmai(s, 1) And pospla(t, 2) > posmai(s, 1) Then
+                        i = 365 / (pospla(t, 2) - pospla(t, 3))
+                        m = pospla(t, 2) - posmai(s, 1)
+                        n = i * m
+                        q = 1
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                        TextProg1.Text = TextProg1.Text + pla(t) + asp(q) + Str(s) + " " + dp + vbCrLf
+                    End If
+                End If
+            Next s
+        Next
+
+        For t = 1 To SE_SIDM_BABYL_HUBER
+            For s = 1 To SE_SIDM_BABYL_HUBER
+                ' Moving cusps against natal planets, conjunction only. No 360 unwrapping is done,
+                ' so only a cusp whose start degree is below its end degree can match.
+                If posmai(t, 2) < pospla(s, 1) And posmai(t, 3) > pospla(s, 1) Then
+                    i = 365 / (posmai(t, 3) - posmai(t, 2))
+                    m = pospla(s, 1) - posmai(t, 2)
+                    n = i * m
+                    q = 1
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg2.Text = TextProg2.Text + Str(t) + asp(q) + pla(s) + " " + dp + vbCrLf
+                End If
+            Next
+        Next
+
+        For t = 1 To SE_SIDM_BABYL_HUBER
+            For s = 1 To SE_SIDM_BABYL_HUBER
+                ' Moving cusps against natal cusps, conjunction only, with the same bracket rule
+                ' as above.
+                If posmai(t, 2) < posmai(s, 1) And posmai(t, 3) > posmai(s, 1) Then
+                    i = 365 / (posmai(t, 3) - posmai(t, 2))
+                    m = posmai(s, 1) - posmai(t, 2)
+                    n = i * m
+                    q = 1
+                    dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
+                    TextProg3.Text = TextProg3.Text + Str(t) + asp(q) + Str(s) + " " + dp + vbCrLf
+                End If
+            Next
+        Next
+
+        For t = 1 To SE_SIDM_BABYL_HUBER
+
+            ' Only runs when planet 2's yearly range encloses the cusp's whole range. m and i
+            ' become degrees per day for the planet and the cusp.
+            If pospla(2, 2) < posmai(t, 2) And pospla(2, 3) > posmai(t, 3) Then
+                m = (pospla(2, 3) - pospla(2, 2)) / 365
+                i = (posmai(t, 3) - posmai(t, 2)) / 365
+
+                ' Steps day by day from day 1 to day 365, moving both points linearly. Day 0 is
+                ' not tested.
+                For e = 1 To 365
+                    diff1 = m * e
+                    b = i * e
+                    diff3 = pospla(2, 2) + diff1
+                    c = posmai(t, 2) + b
+
+                    ' Both positions are scaled by SE_SIDM_B1950 and truncated, so they count as
+                    ' equal when they agree at that resolution.
+                    If Fix(diff3 * SE_SIDM_B1950) = Fix(c * SE_SIDM_B1950) Then
+                        q = 1
+                        dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, e, dp1)
+                        ' Assigns instead of appending, so only the last matching day and cusp
+                        ' remain in the panel.
+                        TextProg4.Text = pla(2) + asp(q) + Str(t) + " " + dp
+                    End If
+                Next
+            End If
+        Next
+
+        ' The result panels and their labels are shown only after all searches have filled them.
+        TextProg.Visible = True
+        TextProg1.Visible = True
+        TextProg2.Visible = True
+        TextProg3.Visible = True
+        TextProg4.Visible = True
+        Label22.Visible = True
+        Label23.Visible = True
+        Label24.Visible = True
+        Label25.Visible = True
+        Label26.Visible = True
+        Label65.Visible = False
+        Text3.Visible = False
+    End Sub
+End Class

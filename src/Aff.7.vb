@@ -1,0 +1,436 @@
+Imports Microsoft.VisualBasic.Compatibility
+
+Partial Class Aff
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Finds the solar return for year ars. It brackets the day on which the Sun reaches its natal
+    ''' longitude sol, interpolates the hour inside that day, then fills recap2, recap3 and
+    ''' maitrisetr and lists their degree meanings.
+    ''' </summary>
+    Public Sub RS()
+
+        Text3.Text = ""
+
+        Call mnuNatal_Click()
+
+        Text3.Visible = True
+        Label65.Visible = True
+        Label65.Text = "Aspects de La R.S. " & ars & "-" & ars + 1
+
+        Dim i, opposant, I2
+        Dim serr2 As String, affdate2 As String
+        Dim sd1, sde, oppo, cd, nsign
+        Dim serr, hstr As String
+        Dim ar, back, reste, prorata, difsol1, difsol, sol1, solay, diff3, diff2, sol, diff, ta, mo, so, ret
+        Dim z, psname As String
+        Dim iflag, ip, d
+        Dim cx2 As String
+        Dim jd1900, jd_ut, hlen, hou
+        Dim yearrs, monthrs As Short
+        Dim dayrs As Short = iday
+        monthrs = imonth
+        yearrs = ars
+        Dim sav1, sav2, sav3, serr21
+        Dim xx(6) As Double, xp(SE_SIDM_ALDEBARAN_15TAU - 1) As Double, xh(SE_SIDM_BABYL_KUGLER3 - 1) As Double
+        Dim hsys As Byte
+        Dim sens As orient
+        Const strflen = 16
+        Dim strsys As New VB6.FixedLengthString(strflen)
+
+        hsys = Asc("g")
+        hou = 0.0#
+        hlen = Len(strsys.Value)
+        tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+        jd_ut = tjd_ut
+        tjd_ut = jd_ut - swe_deltat(jd_ut)
+        jd1900 = tjd_ut - 2415018.5
+        If jd1900 < 0 Then jd1900 = jd1900
+        If tjd_ut = jd_ut Then
+            cx2 = ""
+        Else
+            cx2 = "  UT=" & VB6.Format(tjd_ut)
+        End If
+
+        d = 0
+        ip = 0 'sun
+        iflag = 258
+        psname = New String(Chr(0), SE_SIDM_USER)
+        z = New String(Chr(0), SE_SIDM_B1950)
+        ' swe_calc writes six doubles starting at xx(0). Only xx(0), the ecliptic longitude, is
+        ' read afterwards.
+        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+
+        psname = set_strlen(psname)
+        swe_get_planet_name(ip, z)
+        z = set_strlen(z)
+        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+
+        so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+        mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
+        ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
+        diff = so + mo + ta
+
+        sol = so1 + (so2 / 60) + (so3 / 6000) 'solaire natale en deg
+
+        ' At 0h on the birthday the Sun is already past its natal place, so the bracket starts one
+        ' day earlier, or two days if it is still past at that point.
+        If diff > sol Then ' la solaire vient de passer, on prend trans date t hier
+            affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+            affdate2 = DateAdd(DateInterval.Day, -1, affdate2)
+            ' Day, month and year are cut from fixed positions of the date text, so this relies on
+            ' a dd/mm/yyyy short date format.
+            dayrs = Val(Strings.Left(affdate2, 2))
+            monthrs = Val(Mid(affdate2, 4, 2))
+            yearrs = Val(Strings.Right(affdate2, 4))
+
+            hsys = Asc("g")
+            hou = 0.0#
+            hlen = Len(strsys.Value)
+            tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+            jd_ut = tjd_ut
+            tjd_ut = jd_ut - swe_deltat(jd_ut)
+            jd1900 = tjd_ut - 2415018.5
+            If jd1900 < 0 Then jd1900 = jd1900
+            If tjd_ut = jd_ut Then
+                cx2 = ""
+            Else
+                cx2 = "  UT=" & VB6.Format(tjd_ut)
+            End If
+
+            d = 0
+            ip = 0 'sun
+            iflag = 258
+            psname = New String(Chr(0), SE_SIDM_USER)
+            z = New String(Chr(0), SE_SIDM_B1950)
+            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+
+            psname = set_strlen(psname)
+            swe_get_planet_name(ip, z)
+            z = set_strlen(z)
+            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+
+            so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+            mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
+            ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
+            diff2 = so + mo + ta
+
+            If diff2 > sol Then ' en fait ça commençait déja, on prend trans date t avant hier
+                affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+                affdate2 = DateAdd(DateInterval.Day, -2, affdate2)
+                dayrs = Val(Strings.Left(affdate2, 2))
+                monthrs = Val(Mid(affdate2, 4, 2))
+                yearrs = Val(Strings.Right(affdate2, 4))
+            End If
+
+            ' datersplus is always the day after affdate2. Together they bound the day in which
+            ' the crossing is searched.
+            datersplus = DateAdd(DateInterval.Day, 1, affdate2)
+
+        ElseIf diff < sol Then ' la solaire va passer, on prend trans date t 'actuelle'
+
+            affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+            affdate2 = DateAdd(DateInterval.Day, 1, affdate2)
+            dayrs = Val(Strings.Left(affdate2, 2))
+            monthrs = Val(Mid(affdate2, 4, 2))
+            yearrs = Val(Strings.Right(affdate2, 4))
+
+            hsys = Asc("g")
+            hou = 0.0#
+            hlen = Len(strsys.Value)
+            tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+            jd_ut = tjd_ut
+            tjd_ut = jd_ut - swe_deltat(jd_ut)
+            jd1900 = tjd_ut - 2415018.5
+            If jd1900 < 0 Then jd1900 = jd1900
+            If tjd_ut = jd_ut Then
+                cx2 = ""
+            Else
+                cx2 = "  UT=" & VB6.Format(tjd_ut)
+            End If
+
+            d = 0
+            ip = 0 'sun
+            iflag = 258
+            psname = New String(Chr(0), SE_SIDM_USER)
+            z = New String(Chr(0), SE_SIDM_B1950)
+            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+
+            psname = set_strlen(psname)
+            swe_get_planet_name(ip, z)
+            z = set_strlen(z)
+            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+
+            so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+            mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
+            ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
+            diff3 = so + mo + ta
+
+            ' If the Sun passes its natal place before 0h on the next day, the bracket starts on
+            ' the birthday itself. Otherwise it starts the day after.
+            If diff3 > sol Then
+                affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+                dayrs = Val(Strings.Left(affdate2, 2))
+                monthrs = Val(Mid(affdate2, 4, 2))
+                yearrs = Val(Strings.Right(affdate2, 4))
+            End If
+
+            datersplus = DateAdd(DateInterval.Day, 1, affdate2)
+        Else ' diff = sol
+        End If
+
+
+        affdate = affdate2
+
+        hsys = Asc("g")
+        hou = 0.0#
+        hlen = Len(strsys.Value)
+        tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+        jd_ut = tjd_ut
+        tjd_ut = jd_ut - swe_deltat(jd_ut)
+        jd1900 = tjd_ut - 2415018.5
+        If jd1900 < 0 Then jd1900 = jd1900
+        If tjd_ut = jd_ut Then
+            cx2 = ""
+        Else
+            cx2 = "  UT=" & VB6.Format(tjd_ut)
+        End If
+
+        d = 0
+        ip = 0 'sun
+        iflag = 258
+        psname = New String(Chr(0), SE_SIDM_USER)
+        z = New String(Chr(0), SE_SIDM_B1950)
+        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+        psname = set_strlen(psname)
+        swe_get_planet_name(ip, z)
+        z = set_strlen(z)
+        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+
+        so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+        mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
+        ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
+
+        solay = so + mo + ta
+
+        'CALCUL DE LA DATE
+
+        dayrs = Val(Strings.Left(datersplus, 2))
+        monthrs = Val(Mid(datersplus, 4, 2))
+        yearrs = Val(Strings.Right(datersplus, 4))
+
+        hsys = Asc("g")
+        hou = 0.0#
+        hlen = Len(strsys.Value)
+        tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+        jd_ut = tjd_ut
+        tjd_ut = jd_ut - swe_deltat(jd_ut)
+        jd1900 = tjd_ut - 2415018.5
+        If jd1900 < 0 Then jd1900 = jd1900
+        If tjd_ut = jd_ut Then
+            cx2 = ""
+        Else
+            cx2 = "  UT=" & VB6.Format(tjd_ut)
+        End If
+
+        d = 0
+        ip = 0 'sun
+        iflag = 258
+        psname = New String(Chr(0), SE_SIDM_USER)
+        z = New String(Chr(0), SE_SIDM_B1950)
+        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+        psname = set_strlen(psname)
+        swe_get_planet_name(ip, z)
+        z = set_strlen(z)
+        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+        so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+        mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
+        ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
+
+        sol1 = so + mo + ta
+
+        difsol = sol - solay
+        difsol1 = sol1 - solay
+
+        ' This linear interpolation gives the seconds into the day, rounded to the nearest second.
+        ' For example, solay 100.0, sol1 101.0 and sol 100.5 give 86400 × 0.5 / 1.0 = 43200 s.
+        prorata = ((86400 / difsol1) * difsol) : reste = prorata - Fix(prorata)
+        If reste > 0.5 Then prorata += 1
+        ' diff1 holds whole hours and back holds hundredths of an hour, truncated. For example,
+        ' 45000 s gives 12.5 h, so diff1 is 12 and back is 50.
+        diff1 = Fix(prorata) / 3600 : back = diff1 - Fix(diff1)
+        diff1 = Fix(diff1) : back = Int(back * 100)
+
+        'NOUVEAU CALCUL DE LA DATE (+ temps prorata)
+
+        dayrs = Val(Strings.Left(affdate2, 2))
+        monthrs = Val(Mid(affdate2, 4, 2))
+        yearrs = Val(Strings.Right(affdate2, 4))
+        hsys = Asc("g")
+aa:
+
+        ' back × 60 / 100 turns hundredths of an hour into minutes for the hh:mm text. For
+        ' example, back 50 gives 30 minutes.
+        ar = diff1 + back * 60 / 10000 : ar = Int(ar * 100) : hstr = Str(ar / 100)
+
+        For i = 1 To Len(hstr)
+            serr = Mid(hstr, i, 1)
+            If serr = "." Then serr2 = VB6.Format(Strings.Left(hstr, i - 1), "00") & ":" & VB6.Format(Strings.Right(hstr, Len(hstr) - i), "00")
+        Next i
+        ' When the hour is 0, Str gives no digit before the point, so the text starts " :" and
+        ' needs a leading "00".
+        If Strings.Left(serr2, 2) = " :" Then serr2 = "00" & serr2
+        hou = diff1 + back / 100
+
+        hlen = Len(strsys.Value)
+        tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
+        jd_ut = tjd_ut
+        tjd_ut = jd_ut - swe_deltat(jd_ut)
+        jd1900 = tjd_ut - 2415018.5
+        If jd1900 < 0 Then jd1900 = jd1900
+        If tjd_ut = jd_ut Then
+            cx2 = ""
+        Else
+            cx2 = "  UT=" & VB6.Format(tjd_ut)
+        End If
+
+        ' d restarts at 0 on every pass through aa, so recap2 is refilled from index 1.
+        d = 0
+        For ip = 0 To SE_SIDM_BABYL_ETPSC
+            iflag = 258
+
+            psname = New String(Chr(0), SE_SIDM_USER)
+            z = New String(Chr(0), SE_SIDM_B1950)
+            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
+            psname = set_strlen(psname)
+            swe_get_planet_name(ip, z)
+            z = set_strlen(z)
+            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+
+            ' These two bodies are skipped without advancing d, so recap2 stays packed with no
+            ' gaps.
+            If ip = SE_SIDM_BABYL_KUGLER2 Or ip = SE_SIDM_BABYL_HUBER Then GoTo sd
+
+            d += 1 : so = Val(Strings.Left(Outdeg3(xx(0)), 3))
+            mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) : ta = Val(Mid(Outdeg3(xx(0)), 8, 2))
+
+
+            ' While the Sun's minutes are still below the natal minutes taken from recap(1), the
+            ' chart is recomputed slightly later.
+            If ip = 0 And mo < Val(Strings.Right(recap(1), 2)) Then back += 1 : GoTo aa
+
+
+            ' The position is rounded to the nearest minute, then carried into degrees and wrapped
+            ' at 360. For example, 29°59'45" becomes 30°00', which is sign 2 at 00.
+            If ta > 30 Then mo += 1
+            If mo >= 60 Then so += 1 : mo -= 60
+            If so >= 360 Then so -= 360
+            nsign = 1
+            Do While so >= 30 : so -= 30 : nsign += 1 : Loop
+
+            recap2(d) = VB6.Format(so, "00") & sign(CInt(nsign)) & VB6.Format(mo, "00")
+
+sd:     Next ip
+
+
+        ' Placidus cusps ('P') are requested. The cusps are read from index 1 onward.
+        ret = swe_houses_ex(tjd_ut, iflag, latactu, lonactu, Asc("P"), xp(0), xh(0))
+
+        For i = 1 To SE_SIDM_BABYL_HUBER
+
+            so = Val(Strings.Left(Outdeg3(xp(i)), 3))
+            mo = (Val(Mid(Outdeg3(xp(i)), 5, 2)))
+            ta = (Val(Mid(Outdeg3(xp(i)), 8, 2)))
+            If ta > 30 Then mo += 1
+            If mo >= 60 Then so += 1 : mo -= 60
+            If so >= 360 Then so -= 360
+            nsign = 1
+            Do While so >= 30
+                so -= 30 : nsign += 1
+            Loop
+
+            recap3(i) = VB6.Format(so, "00") & sign(CInt(nsign)) & VB6.Format(mo, "00")
+            maitrisetr(i) = nsign
+
+
+        Next i
+
+        retrogradeRs()
+        RecapitulationTran()
+
+        TextBox1.Text = "Planètes" + Chr(13) & Chr(10)
+        ' The lookup key is the degree without a leading zero, a dash and the sign index, for
+        ' example "5-3". The line after the matching key holds the meaning. If no key matches, the
+        ' row is left out.
+        For d = 1 To SE_SIDM_BABYL_HUBER
+            sav1 = Strings.Left(recap2(d), 2)
+            If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
+            sav2 = Mid(recap2(d), 3, 3)
+
+
+            For I2 = 1 To SE_SIDM_BABYL_HUBER
+                If sav2 = sign(I2) Then
+                    opposant = I2
+                End If
+            Next I2
+
+            sav3 = sav1 & "-" & Trim(Str(opposant))
+
+            ' File number 2 is reused for each row, so it must be closed before the next row opens
+            ' it again.
+            FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
+            Do While Not EOF(2)
+                serr21 = LineInput(2)
+                If serr21 = sav3 Then
+                    serr21 = LineInput(2)
+                    TextBox1.Text = TextBox1.Text & Str(d) & " " & sav1 & "." & sav2 & " = " & serr21 & Chr(13) & Chr(10)
+
+
+                    Exit Do
+                End If
+            Loop
+            FileClose(2)
+        Next d
+
+
+        TextBox1.Text = TextBox1.Text & "Maisons" + Chr(13) & Chr(10)
+        For d = 1 To SE_SIDM_BABYL_HUBER
+            sav1 = Strings.Left(recap3(d), 2)
+            If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
+            sav2 = Mid(recap3(d), 3, 3)
+
+
+            For I2 = 1 To SE_SIDM_BABYL_HUBER
+                If sav2 = sign(I2) Then
+                    opposant = I2
+                End If
+            Next I2
+
+            sav3 = sav1 & "-" & Trim(Str(opposant))
+
+            FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
+            Do While Not EOF(2)
+                serr21 = LineInput(2)
+                If serr21 = sav3 Then
+                    serr21 = LineInput(2)
+                    TextBox1.Text = TextBox1.Text & Str(d) & " " & sav1 & "." & sav2 & "=" & serr21 & Chr(13) & Chr(10)
+
+
+                    Exit Do
+                End If
+            Loop
+            FileClose(2)
+        Next d
+
+
+
+        dessincarteRs()
+    End Sub
+
+
+End Class
