@@ -32,7 +32,7 @@ BI1:
                 ' For rows whose recap2 entry does not end in "r", column 3 is kept at or above
                 ' column 2. For example, 350 and 10 become 350 and 370. Later passes of the j loop
                 ' leave it unchanged.
-                If Right(recap2(i), 1) <> "r" Then
+                If VB.Right(recap2(i), 1) <> "r" Then
                     If pospla(i, 3) < pospla(i, 2) Then
                         pospla(i, 3) = pospla(i, 3) + 360
                     End If
@@ -169,7 +169,7 @@ BI2:
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label34.Text = Now.ToShortDateString & " " & Now.ToShortTimeString
     End Sub
 
@@ -282,6 +282,218 @@ BI2:
     Private Sub minute_Renamed_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles minute_Renamed.TextChanged
 
         imin = Val(minute_Renamed.Text)
+
+    End Sub
+
+    Private Sub Day_Renamed_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Day_Renamed.TextChanged
+
+        iday = Val(Day_Renamed.Text)
+
+    End Sub
+
+    Private Sub Month_Renamed_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Month_Renamed.TextChanged
+
+        imonth = Val(Month_Renamed.Text)
+
+    End Sub
+
+    Private Sub Year_Renamed_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Year_Renamed.TextChanged
+
+        iyear = Val(Year_Renamed.Text)
+
+    End Sub
+
+    ''' <summary>
+    ''' The natal chart, with the study panel holding the theme's saved text.
+    ''' </summary>
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+
+        mnuNatal_Click()
+        ' EnregTxt_Click wrote the text with WriteLine, so it is read back whole with Input.
+        Dim st As String = ""
+        If Dir(fichier) <> "" Then
+            FileOpen(2, fichier, OpenMode.Input)
+            Input(2, st)
+            FileClose(2)
+        End If
+        Text1.Text = st
+        EnregTxt.Enabled = False
+        flagtexte = 0
+        LabEt.Visible = True
+        Text1.Visible = True
+        EnregTxt.Visible = True
+
+    End Sub
+
+    Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
+
+        flagtexte = 1
+        EnregTxt.Enabled = True
+
+    End Sub
+
+    Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+
+        Form1.Show()
+
+    End Sub
+
+    ''' <summary>
+    ''' Transits: the planets at the present moment and the house cusps at the present place
+    ''' around the natal wheel.
+    ''' </summary>
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+
+        mnuNatal_Click()
+        Dim maintenant As Date = Date.UtcNow
+        positionsTran(swe_julday(maintenant.Year, maintenant.Month, maintenant.Day, maintenant.Hour + maintenant.Minute / 60, SE_GREG_CAL), latactu, lonactu)
+        RecapitulationTran()
+        dessincarteprog()
+
+    End Sub
+
+    ''' <summary>
+    ''' Dates Tr.: for each day of the coming year, the positions at 0h of that day and of the next
+    ''' one, which calcdatest searches for hits.
+    ''' </summary>
+    Private Sub Dt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Dt.Click
+
+        Dim i As Integer
+        Dim jour As Date
+        tt.Text = ""
+        For ci = 0 To 364
+            jour = DateAdd(DateInterval.Day, ci + 1, Today)
+            positionsTran(swe_julday(jour.Year, jour.Month, jour.Day, 0, SE_GREG_CAL), latactu, lonactu)
+            For i = 1 To 12
+                pospla(i, 3) = pospla(i, 2)
+            Next
+            jour = DateAdd(DateInterval.Day, ci, Today)
+            positionsTran(swe_julday(jour.Year, jour.Month, jour.Day, 0, SE_GREG_CAL), latactu, lonactu)
+            ' "r" where the body moved backwards between the two days, not across 0 degrees.
+            For i = 1 To 12
+                recap2(i) = VB.Left(recap2(i), 7)
+                If pospla(i, 3) < pospla(i, 2) And pospla(i, 2) - pospla(i, 3) < 180 Then recap2(i) = recap2(i) & "r"
+            Next
+            calcdatest()
+        Next
+
+    End Sub
+
+    Private Sub anrs_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles anrs.TextChanged
+
+        ars = Val(anrs.Text)
+        If ars >= 1000 And ars <= 9999 Then RS()
+
+    End Sub
+
+    Private Sub anpr_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles anpr.TextChanged
+
+        apr = Val(anpr.Text)
+        If apr >= 1000 And apr <= 9999 Then
+            mnuProg_Click()
+            ' The study panel shares its place with the progression lists.
+            LabEt.Visible = False
+            Text1.Visible = False
+            EnregTxt.Visible = False
+        End If
+
+    End Sub
+
+    Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
+
+        Form3.Show()
+
+    End Sub
+
+    Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
+
+        MsgBox(Me.Text, MsgBoxStyle.Information, Command7.Text)
+
+    End Sub
+
+    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+
+        If flagtexte = 1 Then
+            If MsgBox("Enregistrer le texte d'Etude ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Command4.Text) = MsgBoxResult.Yes Then EnregTxt_Click(EnregTxt, New System.EventArgs())
+        End If
+        End
+
+    End Sub
+
+    ''' <summary>
+    ''' The planets at jd into pospla(i, 2) and recap2, "r" ending those that move backwards, and
+    ''' the house cusps at latitude lt and longitude lg into recap3.
+    ''' </summary>
+    Private Sub positionsTran(ByVal jd As Double, ByVal lt As Double, ByVal lg As Double)
+
+        Dim xx(6), xh(13), xa(10) As Double
+        Dim serr As String
+        Dim i, p As Integer
+        For p = 0 To 13
+            ' Bodies 10 and 12 are skipped, as in mnuNatal_Click.
+            If p = 10 Or p = 12 Then Continue For
+            i = i + 1
+            serr = New String(vbNullChar, 255)
+            swe_calc(jd, p, 258, xx(0), serr)
+            pospla(i, 2) = xx(0)
+            ' xx(3) is the speed in longitude.
+            recap2(i) = recapdeg(xx(0)) & IIf(xx(3) < 0, "r", "")
+        Next
+        swe_houses_ex(jd, 258, lt, lg, 80, xh(0), xa(0))
+        For i = 1 To 12
+            recap3(i) = recapdeg(xh(i))
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' A longitude written as recap writes it: degrees within the sign, the sign, the minutes,
+    ''' rounded to the minute as mnuNatal_Click rounds.
+    ''' </summary>
+    Private Function recapdeg(ByVal x As Double) As String
+
+        Dim hh, mm, index
+        hh = Val(VB.Left(Outdeg3(x), 3))
+        mm = Val(Mid(Outdeg3(x), 5, 2))
+        If Val(Mid(Outdeg3(x), 8, 2)) > 30 Then mm = mm + 1
+        If mm >= 60 Then hh = hh + 1 : mm = mm - 60
+        If hh >= 360 Then hh = hh - 360
+        index = 1
+        Do While hh >= 30
+            hh = hh - 30
+            index = index + 1
+        Loop
+        Return VB6.Format(hh, "00") & sign(index) & VB6.Format(mm, "00")
+
+    End Function
+
+    Private Sub Synast_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Synast.Click
+
+        Me.Hide()
+        Gestion.Show()
+
+    End Sub
+
+    ''' <summary>
+    ''' Shown again by Gestion's Ok, the window puts the second theme beside and around the natal
+    ''' chart: its planets at its date and hour, its house cusps at its place.
+    ''' </summary>
+    Private Sub Aff_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+
+        If Visible And oksyn = 1 Then
+            oksyn = 0
+            mnuNatal_Click()
+            positionsTran(swe_julday(iyear2, imonth2, iday2, ihour2 + imin2 / 60, SE_GREG_CAL), lat2, lon2)
+            RecapitulationTran()
+            dessincarteprog()
+        End If
+
+    End Sub
+
+    ' Form1, the startup window, stays hidden behind this one: closing this one ends the program.
+    Private Sub Aff_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+
+        Form1.Close()
 
     End Sub
 End Class

@@ -273,4 +273,18 @@ Partial Friend Class Aff
 
 
     End Sub
+
+    ''' <summary>
+    ''' Shows recap2 (planets) and recap3 (cusps) in the second column, which runs from index 23 at
+    ''' the top down to 12.
+    ''' </summary>
+    Sub RecapitulationTran()
+        Dim x2 As Object
+        For x2 = 1 To SE_SIDM_BABYL_HUBER
+            AffRecap(24 - x2).Text = recap2(x2)
+            AffRecap(24 - x2).Visible = True
+            Label14(24 - x2).Text = recap3(x2)
+            Label14(24 - x2).Visible = True
+        Next
+    End Sub
 End Class

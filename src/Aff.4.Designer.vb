@@ -2729,5 +2729,21 @@ Partial Friend Class Aff
         Me.PerformLayout()
 
 	End Sub
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+	Public WithEvents Out As System.Windows.Forms.PictureBox
+	Public WithEvents Calend As System.Windows.Forms.MonthCalendar
+	Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+	Public WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+	Public WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+	Public WithEvents Label12 As System.Windows.Forms.Label
+	Public WithEvents Label29 As System.Windows.Forms.Label
+	Public WithEvents Label30 As System.Windows.Forms.Label
+	Public WithEvents Label32 As System.Windows.Forms.Label
+	Public WithEvents Label33 As System.Windows.Forms.Label
+	Public WithEvents Label35 As System.Windows.Forms.Label
+	Public WithEvents Label36 As System.Windows.Forms.Label
+	Public WithEvents Synast As System.Windows.Forms.Button
 #End Region 
 End Class

@@ -141,4 +141,46 @@ nextp:
 		iyear = Val(VB.Right(DtB, 4))
 	End Sub
 
+	''' <summary>
+	''' Appends "r" to each R.S. planet in recap2 that moves backwards, by the rules of retrograde,
+	''' comparing with the positions at 0h on the day after the R.S. date (affdate).
+	''' </summary>
+	Sub retrogradeRs()
+		Dim DtB As String
+		DtB = CStr(DateAdd(DateInterval.Day, 1, CDate(affdate)))
+		Dim x12(6) As Double
+		Dim serr As String
+		Dim p, itr, drob, iint, secs, qu, er, findIt, prev, deg
+		tjd_ut = swe_julday(Val(VB.Right(DtB, 4)), Val(Mid(DtB, 4, 2)), Val(VB.Left(DtB, 2)), 0, SE_GREG_CAL)
+		itr = 0
+		For p = 0 To 13
+			If p = 10 Or p = 12 Then Continue For
+			serr = New String(vbNullChar, 255)
+			swe_calc(tjd_ut, p, 258, x12(0), serr)
+			itr = itr + 1
+			drob = Val(VB.Left(Outdeg3(x12(0)), 3))
+			iint = Val(Mid(Outdeg3(x12(0)), 5, 2))
+			secs = Val(Mid(Outdeg3(x12(0)), 8, 2))
+			If secs > 30 Then iint = iint + 1
+			If iint >= 60 Then drob = drob + 1 : iint = iint - 60
+			If drob >= 360 Then drob = drob - 360
+			qu = 1
+			Do While drob >= 30
+				drob = drob - 30
+				qu = qu + 1
+			Loop
+			If itr = 2 Then Continue For
+			findIt = 0
+			For er = 1 To 12
+				If sign(er) = Mid(recap2(itr), 3, 3) Then findIt = er
+			Next
+			' The sign before sign 1 is sign 12.
+			prev = IIf(findIt = 1, 12, findIt - 1)
+			deg = Val(VB.Left(recap2(itr), 2))
+			If (drob >= 25 And deg <= 5 Or drob <= 25 And deg >= 5) And prev = qu Or iint < Val(VB.Right(recap2(itr), 2)) And drob = deg Or drob < deg And findIt = qu Then
+				recap2(itr) = recap2(itr) & "r"
+			End If
+		Next p
+	End Sub
+
 End Class

@@ -78,7 +78,7 @@ Partial Class Aff
         ' day earlier, or two days if it is still past at that point.
         If diff > sol Then ' la solaire vient de passer, on prend trans date t hier
             affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
-            affdate2 = DateAdd(DateInterval.Day, -1, affdate2)
+            affdate2 = DateAdd(DateInterval.Day, -1, CDate(affdate2))
             ' Day, month and year are cut from fixed positions of the date text, so this relies on
             ' a dd/mm/yyyy short date format.
             dayrs = Val(Strings.Left(affdate2, 2))
@@ -119,7 +119,7 @@ Partial Class Aff
 
             If diff2 > sol Then ' en fait ça commençait déja, on prend trans date t avant hier
                 affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
-                affdate2 = DateAdd(DateInterval.Day, -2, affdate2)
+                affdate2 = DateAdd(DateInterval.Day, -2, CDate(affdate2))
                 dayrs = Val(Strings.Left(affdate2, 2))
                 monthrs = Val(Mid(affdate2, 4, 2))
                 yearrs = Val(Strings.Right(affdate2, 4))
@@ -127,12 +127,12 @@ Partial Class Aff
 
             ' datersplus is always the day after affdate2. Together they bound the day in which
             ' the crossing is searched.
-            datersplus = DateAdd(DateInterval.Day, 1, affdate2)
+            datersplus = DateAdd(DateInterval.Day, 1, CDate(affdate2))
 
         ElseIf diff < sol Then ' la solaire va passer, on prend trans date t 'actuelle'
 
             affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
-            affdate2 = DateAdd(DateInterval.Day, 1, affdate2)
+            affdate2 = DateAdd(DateInterval.Day, 1, CDate(affdate2))
             dayrs = Val(Strings.Left(affdate2, 2))
             monthrs = Val(Mid(affdate2, 4, 2))
             yearrs = Val(Strings.Right(affdate2, 4))
@@ -178,7 +178,7 @@ Partial Class Aff
                 yearrs = Val(Strings.Right(affdate2, 4))
             End If
 
-            datersplus = DateAdd(DateInterval.Day, 1, affdate2)
+            datersplus = DateAdd(DateInterval.Day, 1, CDate(affdate2))
         Else ' diff = sol
         End If
 

@@ -63,7 +63,7 @@ Friend Class Gestion
                 Input(1, lieunaiss1)
                 Input(1, latactu1)
                 TextBox1.Text = nom4
-                TextBox2.Text = annee1 & "/" & mois1 & "/" & jour1
+                TextBox2.Text = jour1 & "/" & mois1 & "/" & annee1
                 TextBox3.Text = hr1 & ":" & nbminu1
                 TextBox4.Text = lon1
                 TextBox5.Text = lat1
