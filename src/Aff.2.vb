@@ -335,6 +335,7 @@ BI2:
     Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
 
         Form1.Show()
+        Form1.BringToFront()
 
     End Sub
 

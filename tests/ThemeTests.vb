@@ -53,6 +53,10 @@ Public Class ThemeTests
         Taper(f.anrs, "2026")
         Assert.InRange(Degres(f.AffRecap(23).Text) - Degres(f.AffRecap(0).Text), -1 / 60, 1 / 60)
         Assert.Equal(12, Enumerable.Range(12, 12).Count(Function(i) f.Label14(i).Visible And f.Label14(i).Text <> ""))
+        ' swetest: Mercury moves backwards on 14/07/2026 (-0.63 degree a day); the Sun never does.
+        Assert.EndsWith("r", f.AffRecap(21).Text)
+        Assert.Matches("\d$", f.AffRecap(23).Text)
+        Assert.Contains("QqQ", f.Text3.Text)
         Assert.True(f.Text3.Visible)
         Assert.True(f.Label65.Visible)
     End Sub
