@@ -150,30 +150,21 @@ nextp:
 		DtB = CStr(DateAdd(DateInterval.Day, 1, CDate(affdate)))
 		Dim x12(6) As Double
 		Dim serr As String
-		Dim p, itr, drob, iint, secs, qu, er, findIt, prev, deg
+		Dim p, itr, nxt, drob, iint, qu, findIt, prev, deg
 		tjd_ut = swe_julday(Val(VB.Right(DtB, 4)), Val(Mid(DtB, 4, 2)), Val(VB.Left(DtB, 2)), 0, SE_GREG_CAL)
 		itr = 0
 		For p = 0 To 13
 			If p = 10 Or p = 12 Then Continue For
+			itr = itr + 1
+			If itr = 2 Then Continue For
 			serr = New String(vbNullChar, 255)
 			swe_calc(tjd_ut, p, 258, x12(0), serr)
-			itr = itr + 1
-			drob = Val(VB.Left(Outdeg3(x12(0)), 3))
-			iint = Val(Mid(Outdeg3(x12(0)), 5, 2))
-			secs = Val(Mid(Outdeg3(x12(0)), 8, 2))
-			If secs > 30 Then iint = iint + 1
-			If iint >= 60 Then drob = drob + 1 : iint = iint - 60
-			If drob >= 360 Then drob = drob - 360
-			qu = 1
-			Do While drob >= 30
-				drob = drob - 30
-				qu = qu + 1
-			Loop
-			If itr = 2 Then Continue For
-			findIt = 0
-			For er = 1 To 12
-				If sign(er) = Mid(recap2(itr), 3, 3) Then findIt = er
-			Next
+			' The next day's position, rounded as recap2 is: degree in the sign, sign qu, minutes.
+			nxt = recapdeg(x12(0))
+			drob = Val(VB.Left(nxt, 2))
+			iint = Val(Mid(nxt, 6, 2))
+			qu = Array.IndexOf(sign, Mid(nxt, 3, 3))
+			findIt = Array.IndexOf(sign, Mid(recap2(itr), 3, 3))
 			' The sign before sign 1 is sign 12.
 			prev = IIf(findIt = 1, 12, findIt - 1)
 			deg = Val(VB.Left(recap2(itr), 2))

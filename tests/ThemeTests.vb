@@ -36,7 +36,7 @@ Public Class ThemeTests
         f.Command1.PerformClick()
         f.anpr.Enabled = True
         Taper(f.anpr, "201")
-        Assert.False(f.Label28.Visible)
+        Assert.False(f.AffRecap(23).Visible)
         Taper(f.anpr, "2010")
         Assert.Equal("Progressions Secondaires : 30 ans", f.Label28.Text)
         Assert.True(f.AffRecap(23).Visible)
@@ -50,6 +50,8 @@ Public Class ThemeTests
         Dim f = Ouvrir("Alice Martin")
         f.Command1.PerformClick()
         f.anrs.Enabled = True
+        Taper(f.anrs, "202")
+        Assert.False(f.AffRecap(23).Visible)
         Taper(f.anrs, "2026")
         Assert.InRange(Degres(f.AffRecap(23).Text) - Degres(f.AffRecap(0).Text), -1 / 60, 1 / 60)
         Assert.Equal(12, Enumerable.Range(12, 12).Count(Function(i) f.Label14(i).Visible And f.Label14(i).Text <> ""))
