@@ -370,10 +370,12 @@ BI2:
             Next
             jour = DateAdd(DateInterval.Day, ci, Today)
             positionsTran(swe_julday(jour.Year, jour.Month, jour.Day, 0, SE_GREG_CAL), latactu, lonactu)
-            ' "r" where the body moved backwards between the two days, not across 0 degrees.
+            ' "r" where the body moved backwards between the two days, across 0 degrees too. Then
+            ' body k moves to row k - 1, where calcdatest and calcdatestr read it as pla(k).
             For i = 1 To 12
                 recap2(i) = VB.Left(recap2(i), 7)
-                If pospla(i, 3) < pospla(i, 2) And pospla(i, 2) - pospla(i, 3) < 180 Then recap2(i) = recap2(i) & "r"
+                If pospla(i, 3) <> pospla(i, 2) And (pospla(i, 2) - pospla(i, 3) + 360) Mod 360 < 180 Then recap2(i) = recap2(i) & "r"
+                recap2(i - 1) = recap2(i) : pospla(i - 1, 2) = pospla(i, 2) : pospla(i - 1, 3) = pospla(i, 3)
             Next
             calcdatest()
         Next

@@ -15,7 +15,7 @@ Partial Friend Class Aff
 		' There is one day of motion for each year of life. For example, birth in 1980 and apr =
 		' 2020 give dp = 40, so the progressed date is the birth date plus 40 days.
 		dp = apr - iyear
-		dp1 = CDate(CStr(CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(apr))))
+		dp1 = DateSerial(apr, imonth, iday)
 		anprog = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(iyear))
 		Dim dateprog As String
 		Dim anprg, moisprog, jprog As Short

@@ -10,21 +10,27 @@ Partial Friend Class Aff
         For t = 1 To SE_SIDM_BABYL_HUBER
             For s = 1 To SE_SIDM_BABYL_HUBER
                 ' Unwraps a forward planet whose end position passed 0°, e.g. start 350, end 20
-                ' becomes end 380. This writes into pospla itself, so every later section sees the
+                ' becomes end 380, and a retrograde one the other way, e.g. start 5, end 355
+                ' becomes end -5. This writes into pospla itself, so every later section sees the
                 ' unwrapped end value.
                 If Strings.Right(recap2(t), 1) <> "r" Then
                     If pospla(t, 3) < pospla(t, 2) Then
                         pospla(t, 3) = pospla(t, 3) + 360
                     End If
+                ElseIf pospla(t, 3) > pospla(t, 2) Then
+                    pospla(t, 3) = pospla(t, 3) - 360
                 End If
+                ' Targets below the start are lifted by 360 to meet an unwrapped end.
+                o = pospla(s, 1)
+                If o < pospla(t, 2) Then o = o + 360
                 ' Both bounds are strict, so a target exactly at the start or end position is not
                 ' listed, and the divisor below is always positive.
-                If pospla(t, 2) < pospla(s, 1) And pospla(t, 3) > pospla(s, 1) Then
+                If pospla(t, 2) < o And pospla(t, 3) > o Then
                     ' Linear interpolation across the year: i is days per degree of motion, m is
                     ' degrees still to travel to the target. Example: start 10, end 40, natal 25
                     ' gives i = 365/30 ≈ 12.17, m = 15, n ≈ 182.5 days after dp1.
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
-                    m = pospla(s, 1) - pospla(t, 2)
+                    m = o - pospla(t, 2)
                     n = i * m
                     q = 1
                     dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -38,6 +44,7 @@ Partial Friend Class Aff
                 If o > 360 Then
                     o = o - 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -53,6 +60,7 @@ Partial Friend Class Aff
                 If o < 0 Then
                     o = o + 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -66,6 +74,7 @@ Partial Friend Class Aff
                 If o > 360 Then
                     o = o - 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -79,6 +88,7 @@ Partial Friend Class Aff
                 If o < 0 Then
                     o = o + 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -92,6 +102,7 @@ Partial Friend Class Aff
                 If o > 360 Then
                     o = o - 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -105,6 +116,7 @@ Partial Friend Class Aff
                 If o < 0 Then
                     o = o + 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -118,6 +130,7 @@ Partial Friend Class Aff
                 If o > 360 Then
                     o = o - 360
                 End If
+                If o < pospla(t, 2) Then o = o + 360
                 If pospla(t, 2) < o And pospla(t, 3) > o Then
                     i = 365 / (pospla(t, 3) - pospla(t, 2))
                     m = o - pospla(t, 2)
@@ -131,12 +144,14 @@ Partial Friend Class Aff
                 ' whose end lies below its start only matches in this block, where the bounds and
                 ' subtraction are reversed.
                 If Strings.Right(recap2(t), 1) = "r" Then
-                    'retrograde planets do not expand, calculate backwards
-                    If pospla(t, 2) > pospla(s, 1) And pospla(t, 3) < pospla(s, 1) Then
+                    'retrograde planets calculate backwards, targets above the start lowered by 360
+                    o = pospla(s, 1)
+                    If o > pospla(t, 2) Then o = o - 360
+                    If pospla(t, 2) > o And pospla(t, 3) < o Then
                         ' Example: start 50, end 30, natal 40 gives i = 365/20 = 18.25, m = 10, n
                         ' = 182.5 days.
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
-                        m = pospla(t, 2) - pospla(s, 1)
+                        m = pospla(t, 2) - o
                         n = i * m
                         q = 1
                         dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -147,6 +162,7 @@ Partial Friend Class Aff
                     If o > 360 Then
                         o = o - 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -160,6 +176,7 @@ Partial Friend Class Aff
                     If o < 0 Then
                         o = o + 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -173,6 +190,7 @@ Partial Friend Class Aff
                     If o > 360 Then
                         o = o - 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -186,6 +204,7 @@ Partial Friend Class Aff
                     If o < 0 Then
                         o = o + 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -199,6 +218,7 @@ Partial Friend Class Aff
                     If o > 360 Then
                         o = o - 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -212,6 +232,7 @@ Partial Friend Class Aff
                     If o < 0 Then
                         o = o + 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -225,6 +246,7 @@ Partial Friend Class Aff
                     If o > 360 Then
                         o = o - 360
                     End If
+                    If o > pospla(t, 2) Then o = o - 360
                     If pospla(t, 2) > o And pospla(t, 3) < o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
                         m = pospla(t, 2) - o
@@ -242,13 +264,14 @@ Partial Friend Class Aff
                 If Strings.Right(recap2(t), 1) <> "r" Then
                     'no retrogrades
                     n = pospla(t, 3)
-                    If n > 360 Then
-                        n = n - 360
+                    o = posmai(s, 1)
+                    If o < pospla(t, 2) Then
+                        o = o + 360
                     End If
                     ' Moving planets against natal cusps; only conjunctions are listed here.
-                    If pospla(t, 2) < posmai(s, 1) And n > posmai(s, 1) Then
+                    If pospla(t, 2) < o And n > o Then
                         i = 365 / (n - pospla(t, 2))
-                        m = posmai(s, 1) - pospla(t, 2)
+                        m = o - pospla(t, 2)
                         n = i * m
                         q = 1
                         dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -258,9 +281,11 @@ Partial Friend Class Aff
                     End If
                 Else
                     'retrogrades
-                    If pospla(t, 3) < posmai(s, 1) And pospla(t, 2) > posmai(s, 1) Then
+                    o = posmai(s, 1)
+                    If o > pospla(t, 2) Then o = o - 360
+                    If pospla(t, 3) < o And pospla(t, 2) > o Then
                         i = 365 / (pospla(t, 2) - pospla(t, 3))
-                        m = pospla(t, 2) - posmai(s, 1)
+                        m = pospla(t, 2) - o
                         n = i * m
                         q = 1
                         dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -272,11 +297,16 @@ Partial Friend Class Aff
 
         For t = 1 To SE_SIDM_BABYL_HUBER
             For s = 1 To SE_SIDM_BABYL_HUBER
-                ' Moving cusps against natal planets, conjunction only. No 360 unwrapping is done,
-                ' so only a cusp whose start degree is below its end degree can match.
-                If posmai(t, 2) < pospla(s, 1) And posmai(t, 3) > pospla(s, 1) Then
+                ' Moving cusps against natal planets, conjunction only. A cusp whose end passed 0°
+                ' is unwrapped in posmai itself, as the planets are above.
+                If posmai(t, 3) < posmai(t, 2) Then
+                    posmai(t, 3) = posmai(t, 3) + 360
+                End If
+                o = pospla(s, 1)
+                If o < posmai(t, 2) Then o = o + 360
+                If posmai(t, 2) < o And posmai(t, 3) > o Then
                     i = 365 / (posmai(t, 3) - posmai(t, 2))
-                    m = pospla(s, 1) - posmai(t, 2)
+                    m = o - posmai(t, 2)
                     n = i * m
                     q = 1
                     dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -289,9 +319,11 @@ Partial Friend Class Aff
             For s = 1 To SE_SIDM_BABYL_HUBER
                 ' Moving cusps against natal cusps, conjunction only, with the same bracket rule
                 ' as above.
-                If posmai(t, 2) < posmai(s, 1) And posmai(t, 3) > posmai(s, 1) Then
+                o = posmai(s, 1)
+                If o < posmai(t, 2) Then o = o + 360
+                If posmai(t, 2) < o And posmai(t, 3) > o Then
                     i = 365 / (posmai(t, 3) - posmai(t, 2))
-                    m = posmai(s, 1) - posmai(t, 2)
+                    m = o - posmai(t, 2)
                     n = i * m
                     q = 1
                     dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, n, dp1)
@@ -321,9 +353,7 @@ Partial Friend Class Aff
                     If Fix(diff3 * SE_SIDM_B1950) = Fix(c * SE_SIDM_B1950) Then
                         q = 1
                         dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, e, dp1)
-                        ' Assigns instead of appending, so only the last matching day and cusp
-                        ' remain in the panel.
-                        TextProg4.Text = pla(2) + asp(q) + Str(t) + " " + dp
+                        TextProg4.Text = TextProg4.Text + pla(2) + asp(q) + Str(t) + " " + dp + vbCrLf
                     End If
                 Next
             End If

@@ -73,11 +73,13 @@ Partial Class Aff
         diff = so + mo + ta
 
         sol = so1 + (so2 / 60) + (so3 / 6000) 'solaire natale en deg
+        ' Each Sun position is taken within 180° of sol, so 359.9 against a natal 0.2 reads -0.1.
+        diff = diff - 360 * Math.Round((diff - sol) / 360)
 
         ' At 0h on the birthday the Sun is already past its natal place, so the bracket starts one
         ' day earlier, or two days if it is still past at that point.
         If diff > sol Then ' la solaire vient de passer, on prend trans date t hier
-            affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+            affdate2 = DateSerial(ars, imonth, iday)
             affdate2 = DateAdd(DateInterval.Day, -1, CDate(affdate2))
             ' Day, month and year are cut from fixed positions of the date text, so this relies on
             ' a dd/mm/yyyy short date format.
@@ -116,9 +118,10 @@ Partial Class Aff
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
             ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
             diff2 = so + mo + ta
+            diff2 = diff2 - 360 * Math.Round((diff2 - sol) / 360)
 
             If diff2 > sol Then ' en fait ça commençait déja, on prend trans date t avant hier
-                affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+                affdate2 = DateSerial(ars, imonth, iday)
                 affdate2 = DateAdd(DateInterval.Day, -2, CDate(affdate2))
                 dayrs = Val(Strings.Left(affdate2, 2))
                 monthrs = Val(Mid(affdate2, 4, 2))
@@ -131,7 +134,7 @@ Partial Class Aff
 
         ElseIf diff < sol Then ' la solaire va passer, on prend trans date t 'actuelle'
 
-            affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+            affdate2 = DateSerial(ars, imonth, iday)
             affdate2 = DateAdd(DateInterval.Day, 1, CDate(affdate2))
             dayrs = Val(Strings.Left(affdate2, 2))
             monthrs = Val(Mid(affdate2, 4, 2))
@@ -168,11 +171,12 @@ Partial Class Aff
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
             ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
             diff3 = so + mo + ta
+            diff3 = diff3 - 360 * Math.Round((diff3 - sol) / 360)
 
             ' If the Sun passes its natal place before 0h on the next day, the bracket starts on
             ' the birthday itself. Otherwise it starts the day after.
             If diff3 > sol Then
-                affdate2 = CDate(Str(iday) & "/" & Str(imonth) & "/" & Str(ars))
+                affdate2 = DateSerial(ars, imonth, iday)
                 dayrs = Val(Strings.Left(affdate2, 2))
                 monthrs = Val(Mid(affdate2, 4, 2))
                 yearrs = Val(Strings.Right(affdate2, 4))
@@ -180,6 +184,8 @@ Partial Class Aff
 
             datersplus = DateAdd(DateInterval.Day, 1, CDate(affdate2))
         Else ' diff = sol
+            affdate2 = DateSerial(ars, imonth, iday)
+            datersplus = DateAdd(DateInterval.Day, 1, CDate(affdate2))
         End If
 
 
@@ -216,6 +222,7 @@ Partial Class Aff
         ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
 
         solay = so + mo + ta
+        solay = solay - 360 * Math.Round((solay - sol) / 360)
 
         'CALCUL DE LA DATE
 
@@ -253,6 +260,7 @@ Partial Class Aff
         ta = (Val(Mid(Outdeg3(xx(0)), 8, 2))) / 6000
 
         sol1 = so + mo + ta
+        sol1 = sol1 - 360 * Math.Round((sol1 - sol) / 360)
 
         difsol = sol - solay
         difsol1 = sol1 - solay
@@ -320,9 +328,9 @@ aa:
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) : ta = Val(Mid(Outdeg3(xx(0)), 8, 2))
 
 
-            ' While the Sun's minutes are still below the natal minutes taken from recap(1), the
-            ' chart is recomputed slightly later.
-            If ip = 0 And mo < Val(Strings.Right(recap(1), 2)) Then back += 1 : GoTo aa
+            ' While the Sun is still a minute or more behind the natal Sun (pospla(1, 1), rounded
+            ' to the minute as recap(1) shows it), the chart is recomputed slightly later.
+            If ip = 0 And ((pospla(1, 1) - so + 540) Mod 360 - 180) * 60 - mo > 0.5 Then back += 1 : GoTo aa
 
 
             ' The position is rounded to the nearest minute, then carried into degrees and wrapped

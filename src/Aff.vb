@@ -14,11 +14,16 @@ Partial Friend Class Aff
 				If VB.Right(recap2(i), 1) <> "r" Then
 					' Moving direct across 0° makes the end smaller than the start. Adding 360
 					' keeps the interval in one piece. For example, 359.5 to 0.3 becomes 359.5 to
-					' 360.3, so a target of 359.8 falls inside it.
+					' 360.3, so a target of 359.8 falls inside it, and a target of 0.1, lifted to
+					' 360.1, too. A retrograde end is lowered the same way.
 					If pospla(i, 3) < pospla(i, 2) Then pospla(i, 3) = pospla(i, 3) + 360
+				ElseIf pospla(i, 3) > pospla(i, 2) Then
+					pospla(i, 3) = pospla(i, 3) - 360
 				End If
 				'(demi) direct
-				If pospla(i, 2) <= pospla(j, 1) And pospla(i, 3) > pospla(j, 1) Then
+				w2 = pospla(j, 1)
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
+				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 1
 					' The hit date is ci days after today.
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -35,6 +40,7 @@ Partial Friend Class Aff
 				' Targets are kept in 0–360. For example, a point at 330 plus 60 gives 390, which
 				' becomes 30.
 				If w2 > 360 Then w2 = w2 - 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 2
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -46,6 +52,7 @@ Partial Friend Class Aff
 				End If
 				w2 = pospla(j, 1) - 60
 				If w2 < 0 Then w2 = w2 + 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 2
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -57,6 +64,7 @@ Partial Friend Class Aff
 				End If
 				w2 = pospla(j, 1) + 90
 				If w2 > 360 Then w2 = w2 - 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 3
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -68,6 +76,7 @@ Partial Friend Class Aff
 				End If
 				w2 = pospla(j, 1) - 90
 				If w2 < 0 Then w2 = w2 + 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 3
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -79,6 +88,7 @@ Partial Friend Class Aff
 				End If
 				w2 = pospla(j, 1) + 120
 				If w2 > 360 Then w2 = w2 - 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 4
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -90,6 +100,7 @@ Partial Friend Class Aff
 				End If
 				w2 = pospla(j, 1) - 120
 				If w2 < 0 Then w2 = w2 + 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 4
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -102,6 +113,7 @@ Partial Friend Class Aff
 				' Only +180 is tested because +180 and −180 give the same longitude.
 				w2 = pospla(j, 1) + 180
 				If w2 > 360 Then w2 = w2 - 360
+				If w2 < pospla(i, 2) Then w2 = w2 + 360
 				If pospla(i, 2) <= w2 And pospla(i, 3) > w2 Then
 					q = 5
 					dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -114,7 +126,9 @@ Partial Friend Class Aff
 				' The retrograde tests run only when recap2 ends in "r".
 				If VB.Right(recap2(i), 1) = "r" Then
 					'(demi) retro
-					If pospla(i, 2) >= pospla(j, 1) And pospla(i, 3) < pospla(j, 1) Then
+					w2 = pospla(j, 1)
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
+					If pospla(i, 2) >= w2 And pospla(i, 3) < w2 Then
 						q = 1
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
 						nab = i
@@ -125,6 +139,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) + 60
 					If w2 > 360 Then w2 = w2 - 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 2
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -136,6 +151,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) - 60
 					If w2 < 0 Then w2 = w2 + 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 2
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -147,6 +163,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) + 90
 					If w2 > 360 Then w2 = w2 - 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 3
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -158,6 +175,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) - 90
 					If w2 < 0 Then w2 = w2 + 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 3
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -169,6 +187,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) + 120
 					If w2 > 360 Then w2 = w2 - 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 4
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -180,6 +199,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) - 120
 					If w2 < 0 Then w2 = w2 + 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 4
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)
@@ -191,6 +211,7 @@ Partial Friend Class Aff
 					End If
 					w2 = pospla(j, 1) + 180
 					If w2 > 360 Then w2 = w2 - 360
+					If w2 > pospla(i, 2) Then w2 = w2 - 360
 					If pospla(i, 2) > w2 And pospla(i, 3) <= w2 Then
 						q = 5
 						dp = DateAdd(VB.DateInterval.Day, ci, Today)

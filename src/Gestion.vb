@@ -52,16 +52,16 @@ Friend Class Gestion
         FileOpen(1, filenom, OpenMode.Input)
         While Not EOF(1)
             Input(1, nom4)
+            Input(1, annee1)
+            Input(1, mois1)
+            Input(1, jour1)
+            Input(1, hr1)
+            Input(1, nbminu1)
+            Input(1, lon1)
+            Input(1, lat1)
+            Input(1, lieunaiss1)
+            Input(1, latactu1)
             If nom3 = nom4 Then
-                Input(1, annee1)
-                Input(1, mois1)
-                Input(1, jour1)
-                Input(1, hr1)
-                Input(1, nbminu1)
-                Input(1, lon1)
-                Input(1, lat1)
-                Input(1, lieunaiss1)
-                Input(1, latactu1)
                 TextBox1.Text = nom4
                 TextBox2.Text = jour1 & "/" & mois1 & "/" & annee1
                 TextBox3.Text = hr1 & ":" & nbminu1

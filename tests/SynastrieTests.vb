@@ -30,4 +30,12 @@ Public Class SynastrieTests
         Assert.Equal(avant, Enumerable.Range(12, 12).Select(Function(i) f.AffRecap(i).Text).ToList())
     End Sub
 
+    <Fact>
+    Public Sub TextMatchingAnotherField_FillsNothing()
+        Ouvrir("Alice Martin").Synast.PerformClick()
+        Forms.Gestion.Combo1.Text = "1965"
+        Assert.Equal("", Forms.Gestion.TextBox1.Text)
+        Forms.Gestion.Button1.PerformClick()
+    End Sub
+
 End Class

@@ -63,4 +63,48 @@ Public Class ThemeTests
         Assert.True(f.Label65.Visible)
     End Sub
 
+    ''' <summary>
+    ''' Farid Benali, 20/03/2000 12:00 UT at Lille: swetest gives the Sun at 0 Aries 10'57" and the
+    ''' Moon at 183.98; the Midheaven is at 1 Aries 13'. In 2014 the progressed Moon goes from 351.4
+    ''' to 4.9 degrees.
+    ''' </summary>
+    <Fact>
+    Public Sub Progressions_ListContactsAcross0Degrees()
+        Dim f = Ouvrir("Farid Benali")
+        f.anpr.Enabled = True
+        Taper(f.anpr, "2014")
+        Assert.Contains("WqQ 12/11/2014", f.TextProg.Text)
+        Assert.Contains("WwW 23/02/2015", f.TextProg.Text)
+        Assert.Contains("Wq 10 10/12/2014", f.TextProg1.Text)
+        ' Mercury backwards from 0.4 to 359.9, and the Midheaven forwards from 359.9 to 0.4.
+        Module1.pospla(3, 2) = 0.4 : Module1.pospla(3, 3) = 359.9 : Module1.recap2(3) = "00bel24r"
+        Module1.posmai(10, 2) = 359.9 : Module1.posmai(10, 3) = 0.4
+        f.recherchedatesprog()
+        Assert.Contains("EqQ 25/08/2014", f.TextProg.Text)
+        Assert.Contains(" 10qQ 12/10/2014", f.TextProg2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SolarReturn_FindsTheSunAcross0Degrees()
+        Dim f = Ouvrir("Farid Benali")
+        f.anrs.Enabled = True
+        Taper(f.anrs, "2027")
+        Assert.Equal("21/03/2027", Module1.affdate)
+        Assert.Equal("00bel11", f.AffRecap(23).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Emma Leroy, 29/02/1984 09:48 UT: swetest gives the Sun at 10 Pisces 00'05".
+    ''' </summary>
+    <Fact>
+    Public Sub LeapDayBirth_ProgressionsAndSolarReturnInACommonYear()
+        Dim f = Ouvrir("Emma Leroy")
+        f.anpr.Enabled = True
+        Taper(f.anpr, "2010")
+        Assert.Equal("Progressions Secondaires : 26 ans", f.Label28.Text)
+        f.anrs.Enabled = True
+        Taper(f.anrs, "2027")
+        Assert.Equal("10poi00", f.AffRecap(23).Text)
+    End Sub
+
 End Class
