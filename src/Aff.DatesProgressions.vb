@@ -7,8 +7,8 @@ Partial Friend Class Aff
         Dim i, m, n, o, p, r, s, t, u, e, b, c
         ' Every hit below is appended, so the panels must be emptied first.
         TextProg.Text = "" : TextProg1.Text = "" : TextProg2.Text = "" : TextProg3.Text = "" : TextProg4.Text = ""
-        For t = 1 To SE_SIDM_BABYL_HUBER
-            For s = 1 To SE_SIDM_BABYL_HUBER
+        For t = 1 To 12
+            For s = 1 To 12
                 ' Unwraps a forward planet whose end position passed 0°, e.g. start 350, end 20
                 ' becomes end 380, and a retrograde one the other way, e.g. start 5, end 355
                 ' becomes end -5. This writes into pospla itself, so every later section sees the
@@ -259,8 +259,8 @@ Partial Friend Class Aff
             Next
         Next
 
-        For t = 1 To SE_SIDM_BABYL_HUBER
-            For s = 1 To SE_SIDM_BABYL_HUBER
+        For t = 1 To 12
+            For s = 1 To 12
                 If Strings.Right(recap2(t), 1) <> "r" Then
                     'no retrogrades
                     n = pospla(t, 3)
@@ -295,8 +295,8 @@ Partial Friend Class Aff
             Next s
         Next
 
-        For t = 1 To SE_SIDM_BABYL_HUBER
-            For s = 1 To SE_SIDM_BABYL_HUBER
+        For t = 1 To 12
+            For s = 1 To 12
                 ' Moving cusps against natal planets, conjunction only. A cusp whose end passed 0°
                 ' is unwrapped in posmai itself, as the planets are above.
                 If posmai(t, 3) < posmai(t, 2) Then
@@ -315,8 +315,8 @@ Partial Friend Class Aff
             Next
         Next
 
-        For t = 1 To SE_SIDM_BABYL_HUBER
-            For s = 1 To SE_SIDM_BABYL_HUBER
+        For t = 1 To 12
+            For s = 1 To 12
                 ' Moving cusps against natal cusps, conjunction only, with the same bracket rule
                 ' as above.
                 o = posmai(s, 1)
@@ -332,7 +332,7 @@ Partial Friend Class Aff
             Next
         Next
 
-        For t = 1 To SE_SIDM_BABYL_HUBER
+        For t = 1 To 12
 
             ' Only runs when planet 2's yearly range encloses the cusp's whole range. m and i
             ' become degrees per day for the planet and the cusp.
@@ -348,9 +348,9 @@ Partial Friend Class Aff
                     diff3 = pospla(2, 2) + diff1
                     c = posmai(t, 2) + b
 
-                    ' Both positions are scaled by SE_SIDM_B1950 and truncated, so they count as
-                    ' equal when they agree at that resolution.
-                    If Fix(diff3 * SE_SIDM_B1950) = Fix(c * SE_SIDM_B1950) Then
+                    ' Both positions are scaled by 20 and truncated, so they count as equal when
+                    ' they agree to a twentieth of a degree.
+                    If Fix(diff3 * 20) = Fix(c * 20) Then
                         q = 1
                         dp = DateAdd(Microsoft.VisualBasic.DateInterval.Day, e, dp1)
                         TextProg4.Text = TextProg4.Text + pla(2) + asp(q) + Str(t) + " " + dp + vbCrLf

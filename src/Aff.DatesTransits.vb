@@ -5,7 +5,7 @@ Partial Friend Class Aff
 	Sub calcdatest()
 		Dim i, j, w2 As Object
 		For i = 6 To 9
-			For j = 1 To SE_SIDM_BABYL_HUBER
+			For j = 1 To 12
 				' These are cleared for each pair, so values from an earlier hit do not carry
 				' over.
 				nab = 0

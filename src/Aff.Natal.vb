@@ -3,14 +3,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class Aff
     Inherits System.Windows.Forms.Form
 
-    Private Const SE_SIDM_BABYL_KUGLER2 As Integer = 10
-    Private Const SE_SIDM_BABYL_KUGLER3 As Integer = 11
-    Private Const SE_SIDM_BABYL_HUBER As Integer = 12
-    Private Const SE_SIDM_BABYL_ETPSC As Integer = 13
-    Private Const SE_SIDM_ALDEBARAN_15TAU As Integer = 14
-    Private Const SE_SIDM_B1950 As Integer = 20
-    Private Const SE_SIDM_USER As Integer = 255
-
 #Region "Code généré par le Concepteur Windows Form "
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 #End Region
@@ -52,10 +44,10 @@ Partial Friend Class Aff
         Dim myName As VB6.FixedLengthString
         ' Only elements 12 to 23 are hidden. Elements 0 to 11 stay visible for the twelve
         ' positions that Recapitulation fills.
-        For i = SE_SIDM_BABYL_HUBER To 23
+        For i = 12 To 23
             Label14(i).Visible = False
         Next i
-        For i = SE_SIDM_BABYL_HUBER To 23
+        For i = 12 To 23
             AffRecap(i).Visible = False
         Next i
         ' swe_calc writes six doubles. swe_houses_ex writes cusps into indices 1 to 12 and ten
@@ -91,12 +83,12 @@ Partial Friend Class Aff
                 jsd1 = "  UT=" & VB6.Format(tjd_ut)
             End If
             i = 0
-            For ipl = 0 To SE_SIDM_BABYL_ETPSC
+            For ipl = 0 To 13
                 flg1 = 258
                 ' The native call writes into these buffers, so they must be allocated before it
                 ' runs.
-                serr = New String(vbNullChar, SE_SIDM_USER)
-                iplname = New String(vbNullChar, SE_SIDM_B1950)
+                serr = New String(vbNullChar, 255)
+                iplname = New String(vbNullChar, 20)
                 res = swe_calc(gjd2u, ipl, flg1, loc(0), serr)
                 serr = set_strlen(serr)
 
@@ -108,7 +100,7 @@ Partial Friend Class Aff
 
                 ' Bodies 10 and 12 are skipped, so the 14 bodies 0 to 13 fill slots 1 to 12 of
                 ' pospla and recap.
-                If ipl = SE_SIDM_BABYL_KUGLER2 Or ipl = SE_SIDM_BABYL_HUBER Then
+                If ipl = 10 Or ipl = 12 Then
                 Else
                     i = i + 1
                     ' Outdeg3 text is read by position: degrees in characters 1 to 3, minutes in 5
@@ -140,7 +132,7 @@ Partial Friend Class Aff
             Next ipl
 
             res = swe_houses_ex(tjd_ut, flg1, lat, lon, 80, hcusps(0), ascmc(0))
-            For i = 1 To SE_SIDM_BABYL_HUBER
+            For i = 1 To 12
                 hh = Val(Strings.Left(Outdeg3(hcusps(i)), 3))
                 mm = Val(Mid(Outdeg3(hcusps(i)), 5, 2))
                 seco = Val(Mid(Outdeg3(hcusps(i)), 8, 2))
@@ -161,15 +153,15 @@ Partial Friend Class Aff
                 maitrisenl(i) = index
             Next i
 
-            For i = 1 To SE_SIDM_BABYL_KUGLER2
+            For i = 1 To 10
                 For ipl = 1 To 4 'on remet à zéro les maitrenl
                     maitrenl(i, ipl) = "0"
                 Next
             Next
             ' Records up to two houses whose cusp sign matches a body's sign. "0" means no match,
             ' and any later match overwrites slot 2.
-            For i = 1 To SE_SIDM_BABYL_KUGLER2
-                For hsys = 1 To SE_SIDM_BABYL_HUBER
+            For i = 1 To 10
+                For hsys = 1 To 12
                     ' Bodies 3 and 4 also match a second sign, stored in slots 3 and 4.
                     If i = 3 Or i = 4 Then
                         If plansign(i, 1) = maitrisenl(hsys) Then
@@ -203,13 +195,13 @@ Partial Friend Class Aff
             Call Recapitulation()
             TextBox1.Text = "Planètes" & vbNewLine
 
-            For i = 1 To SE_SIDM_BABYL_HUBER
+            For i = 1 To 12
                 ddd = Strings.Left(recap(i), 2)
                 ' Drops a leading zero so "05" builds the key "5-3".
                 If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
                 aaa = Mid(recap(i), 3, 3)
                 ' If no sign matches, GinA keeps its previous value.
-                For hsys = 1 To SE_SIDM_BABYL_HUBER
+                For hsys = 1 To 12
                     If aaa = sign(hsys) Then
                         GinA = hsys
                     End If
@@ -229,11 +221,11 @@ Partial Friend Class Aff
                 FileClose(2)
             Next i
             TextBox1.Text = TextBox1.Text & "Maisons" & vbNewLine
-            For i = 1 To SE_SIDM_BABYL_HUBER
+            For i = 1 To 12
                 ddd = Strings.Left(recap1(i), 2)
                 If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
                 aaa = Mid(recap1(i), 3, 3)
-                For hsys = 1 To SE_SIDM_BABYL_HUBER
+                For hsys = 1 To 12
                     If aaa = sign(hsys) Then
                         GinA = hsys
                     End If
@@ -260,14 +252,14 @@ Partial Friend Class Aff
     ''' </summary>
     Sub Recapitulation()
         Dim x2 As Object
-        For x2 = 1 To SE_SIDM_BABYL_HUBER
+        For x2 = 1 To 12
             'affichage texte
 
             AffRecap(x2 - 1).Text = recap(x2)
 
         Next
         'affichage maison
-        For x2 = 1 To SE_SIDM_BABYL_HUBER
+        For x2 = 1 To 12
             Label14(x2 - 1).Text = recap1(x2)
         Next
 
@@ -280,7 +272,7 @@ Partial Friend Class Aff
     ''' </summary>
     Sub RecapitulationTran()
         Dim x2 As Object
-        For x2 = 1 To SE_SIDM_BABYL_HUBER
+        For x2 = 1 To 12
             AffRecap(24 - x2).Text = recap2(x2)
             AffRecap(24 - x2).Visible = True
             Label14(24 - x2).Text = recap3(x2)

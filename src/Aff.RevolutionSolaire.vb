@@ -32,7 +32,7 @@ Partial Class Aff
         monthrs = imonth
         yearrs = ars
         Dim sav1, sav2, sav3, serr21
-        Dim xx(6) As Double, xp(SE_SIDM_ALDEBARAN_15TAU - 1) As Double, xh(SE_SIDM_BABYL_KUGLER3 - 1) As Double
+        Dim xx(6) As Double, xp(13) As Double, xh(10) As Double
         Dim hsys As Byte
         Dim sens As orient
         Const strflen = 16
@@ -55,8 +55,8 @@ Partial Class Aff
         d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), SE_SIDM_USER)
-        z = New String(Chr(0), SE_SIDM_B1950)
+        psname = New String(Chr(0), 255)
+        z = New String(Chr(0), 20)
         ' swe_calc writes six doubles starting at xx(0). Only xx(0), the ecliptic longitude, is
         ' read afterwards.
         ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
@@ -64,7 +64,7 @@ Partial Class Aff
         psname = set_strlen(psname)
         swe_get_planet_name(ip, z)
         z = set_strlen(z)
-        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+        z = Strings.Left(z, 10)
 
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
@@ -104,14 +104,14 @@ Partial Class Aff
             d = 0
             ip = 0 'sun
             iflag = 258
-            psname = New String(Chr(0), SE_SIDM_USER)
-            z = New String(Chr(0), SE_SIDM_B1950)
+            psname = New String(Chr(0), 255)
+            z = New String(Chr(0), 20)
             ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
 
             psname = set_strlen(psname)
             swe_get_planet_name(ip, z)
             z = set_strlen(z)
-            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+            z = Strings.Left(z, 10)
 
 
             so = Val(Strings.Left(Outdeg3(xx(0)), 3))
@@ -157,14 +157,14 @@ Partial Class Aff
             d = 0
             ip = 0 'sun
             iflag = 258
-            psname = New String(Chr(0), SE_SIDM_USER)
-            z = New String(Chr(0), SE_SIDM_B1950)
+            psname = New String(Chr(0), 255)
+            z = New String(Chr(0), 20)
             ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
 
             psname = set_strlen(psname)
             swe_get_planet_name(ip, z)
             z = set_strlen(z)
-            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+            z = Strings.Left(z, 10)
 
 
             so = Val(Strings.Left(Outdeg3(xx(0)), 3))
@@ -208,13 +208,13 @@ Partial Class Aff
         d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), SE_SIDM_USER)
-        z = New String(Chr(0), SE_SIDM_B1950)
+        psname = New String(Chr(0), 255)
+        z = New String(Chr(0), 20)
         ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
         psname = set_strlen(psname)
         swe_get_planet_name(ip, z)
         z = set_strlen(z)
-        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+        z = Strings.Left(z, 10)
 
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
@@ -247,13 +247,13 @@ Partial Class Aff
         d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), SE_SIDM_USER)
-        z = New String(Chr(0), SE_SIDM_B1950)
+        psname = New String(Chr(0), 255)
+        z = New String(Chr(0), 20)
         ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
         psname = set_strlen(psname)
         swe_get_planet_name(ip, z)
         z = set_strlen(z)
-        z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+        z = Strings.Left(z, 10)
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
         mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -309,20 +309,20 @@ aa:
 
         ' d restarts at 0 on every pass through aa, so recap2 is refilled from index 1.
         d = 0
-        For ip = 0 To SE_SIDM_BABYL_ETPSC
+        For ip = 0 To 13
             iflag = 258
 
-            psname = New String(Chr(0), SE_SIDM_USER)
-            z = New String(Chr(0), SE_SIDM_B1950)
+            psname = New String(Chr(0), 255)
+            z = New String(Chr(0), 20)
             ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
             psname = set_strlen(psname)
             swe_get_planet_name(ip, z)
             z = set_strlen(z)
-            z = Strings.Left(z, SE_SIDM_BABYL_KUGLER2)
+            z = Strings.Left(z, 10)
 
             ' These two bodies are skipped without advancing d, so recap2 stays packed with no
             ' gaps.
-            If ip = SE_SIDM_BABYL_KUGLER2 Or ip = SE_SIDM_BABYL_HUBER Then GoTo sd
+            If ip = 10 Or ip = 12 Then GoTo sd
 
             d += 1 : so = Val(Strings.Left(Outdeg3(xx(0)), 3))
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) : ta = Val(Mid(Outdeg3(xx(0)), 8, 2))
@@ -349,7 +349,7 @@ sd:     Next ip
         ' Placidus cusps ('P') are requested. The cusps are read from index 1 onward.
         ret = swe_houses_ex(tjd_ut, iflag, latactu, lonactu, Asc("P"), xp(0), xh(0))
 
-        For i = 1 To SE_SIDM_BABYL_HUBER
+        For i = 1 To 12
 
             so = Val(Strings.Left(Outdeg3(xp(i)), 3))
             mo = (Val(Mid(Outdeg3(xp(i)), 5, 2)))
@@ -375,13 +375,13 @@ sd:     Next ip
         ' The lookup key is the degree without a leading zero, a dash and the sign index, for
         ' example "5-3". The line after the matching key holds the meaning. If no key matches, the
         ' row is left out.
-        For d = 1 To SE_SIDM_BABYL_HUBER
+        For d = 1 To 12
             sav1 = Strings.Left(recap2(d), 2)
             If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
             sav2 = Mid(recap2(d), 3, 3)
 
 
-            For I2 = 1 To SE_SIDM_BABYL_HUBER
+            For I2 = 1 To 12
                 If sav2 = sign(I2) Then
                     opposant = I2
                 End If
@@ -407,13 +407,13 @@ sd:     Next ip
 
 
         TextBox1.Text = TextBox1.Text & "Maisons" + Chr(13) & Chr(10)
-        For d = 1 To SE_SIDM_BABYL_HUBER
+        For d = 1 To 12
             sav1 = Strings.Left(recap3(d), 2)
             If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
             sav2 = Mid(recap3(d), 3, 3)
 
 
-            For I2 = 1 To SE_SIDM_BABYL_HUBER
+            For I2 = 1 To 12
                 If sav2 = sign(I2) Then
                     opposant = I2
                 End If

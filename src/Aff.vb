@@ -204,22 +204,22 @@ BI2:
 
 
         ' Slots 12 to 23 are hidden and slots 0 to 11 are blanked, leaving twelve visible slots.
-        For i = SE_SIDM_BABYL_HUBER To 23
+        For i = 12 To 23
             Label14(i).Visible = False
         Next i
 
-        For i = SE_SIDM_BABYL_HUBER To 23
+        For i = 12 To 23
             AffRecap(i).Visible = False
         Next i
 
 
         TextProg.Text = ""
         TextProg.Visible = False
-        For i = 0 To SE_SIDM_BABYL_KUGLER3
+        For i = 0 To 11
             AffRecap(i).Text = ""
         Next i
 
-        For i = 0 To SE_SIDM_BABYL_KUGLER3
+        For i = 0 To 11
             Label14(i).Text = ""
         Next i
 
