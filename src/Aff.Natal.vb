@@ -60,7 +60,7 @@ Partial Friend Class Aff
         ' Decimal hours, for example 14h30 gives 14.5.
         tim = ihour + (imin / CDbl(60))
         grej10 = Len(myName.Value)
-        tjd_ut = swe_julday(iyear, imonth, iday, tim, 1)
+        tjd_ut = swe_julday(iyear, imonth, iday, tim, SE_GREG_CAL)
         ' A nonzero result rejects an impossible date such as 30 February, and nothing else runs.
         utc = swe_date_conversion(iyear, imonth, iday, tim, gcal, tjd_ut)
         If utc <> 0 Then

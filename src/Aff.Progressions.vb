@@ -42,7 +42,7 @@ Partial Friend Class Aff
 		jdm = Len(sname.Value)
 
 		' Planets use 0h of the day, while houses below use the birth hour.
-		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, 1)
+		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, SE_GREG_CAL)
 		hrind = tjd_ut
 		tjd_ut = hrind - swe_deltat(hrind)
 		tjd1900 = tjd_ut - 2415018.5
@@ -102,7 +102,7 @@ Partial Friend Class Aff
 
 		iheure = ihour + imin / 60.0
 		jdm = Len(sname.Value)
-		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, 1)
+		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, SE_GREG_CAL)
 		hrind = tjd_ut
 		tjd_ut = hrind - swe_deltat(hrind)
 		tjd1900 = tjd_ut - 2415018.5
@@ -145,7 +145,7 @@ Partial Friend Class Aff
 		ihsy = 103
 		iheure = 0.0
 		jdm = Len(sname.Value)
-		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, 1)
+		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, SE_GREG_CAL)
 		hrind = tjd_ut
 		tjd_ut = hrind - swe_deltat(hrind)
 		tjd1900 = tjd_ut - 2415018.5
@@ -311,7 +311,7 @@ Partial Friend Class Aff
 		ihsy = 103
 		iheure = 0
 		jdm = Len(sname.Value)
-		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, 1)
+		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, SE_GREG_CAL)
 		hrind = tjd_ut
 		tjd_ut = hrind - swe_deltat(hrind)
 		tjd1900 = tjd_ut - 2415018.5
@@ -357,7 +357,7 @@ Partial Friend Class Aff
 		'***** positions des maisons de l'éphémeride oa date- reprehension *********
 		iheure = ihour + imin / 60.0
 		jdm = Len(sname.Value)
-		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, 1)
+		tjd_ut = swe_julday(anprg, moisprog, jprog, iheure, SE_GREG_CAL)
 		hrind = tjd_ut
 		tjd_ut = hrind - swe_deltat(hrind)
 		tjd1900 = tjd_ut - 2415018.5

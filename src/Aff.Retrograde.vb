@@ -32,7 +32,7 @@ Partial Friend Class Aff
 		jfrL = VB.Len(buf.Value)
 		Dim t_oL12
 		' normal:
-		tjd_ut = swe_julday(iyear, imonth, iday, CDbl(zut), 1)
+		tjd_ut = swe_julday(iyear, imonth, iday, CDbl(zut), SE_GREG_CAL)
 		jheL = swe_date_conversion(iyear, imonth, iday, CDbl(zut), t_o, tjd_ut)
 		If jheL <> 0 Then
 			MsgBox("Illegal Date", MsgBoxStyle.OkOnly, Nothing)
