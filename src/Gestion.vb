@@ -13,7 +13,7 @@ Friend Class Gestion
         ' FileClose with no argument closes every file opened with FileOpen, which frees file
         ' number 1 for the next handler.
         FileOpen(1, mypathnom, OpenMode.Input)
-        Dim nom2, lieunaiss, lat, lon, hr, nbminu, jour, mois, annee, latactu As String
+        Dim nom2, lonactu, lat, lon, hr, nbminu, jour, mois, annee, latactu As String
         While Not EOF(1)
             Input(1, nom2)
             Combo1.Items.Add(nom2)
@@ -24,7 +24,7 @@ Friend Class Gestion
             Input(1, nbminu)
             Input(1, lon)
             Input(1, lat)
-            Input(1, lieunaiss)
+            Input(1, lonactu)
             Input(1, latactu)
 
         End While
@@ -45,7 +45,7 @@ Friend Class Gestion
     ''' name matches exactly.
     ''' </summary>
     Private Sub Combo1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.TextChanged
-        Dim lieunaiss1, lat1, lon1, hr1, nbminu1, jour1, mois1, annee1, nom4, latactu1 As String
+        Dim lonactu1, lat1, lon1, hr1, nbminu1, jour1, mois1, annee1, nom4, latactu1 As String
         Dim nom3 As String = Combo1.Text
         Dim filenom = "c:\U-Land\Ressources\NomsEtude.txt"
 
@@ -59,7 +59,7 @@ Friend Class Gestion
             Input(1, nbminu1)
             Input(1, lon1)
             Input(1, lat1)
-            Input(1, lieunaiss1)
+            Input(1, lonactu1)
             Input(1, latactu1)
             If nom3 = nom4 Then
                 TextBox1.Text = nom4
@@ -67,7 +67,7 @@ Friend Class Gestion
                 TextBox3.Text = hr1 & ":" & nbminu1
                 TextBox4.Text = lon1
                 TextBox5.Text = lat1
-                TextBox6.Text = lieunaiss1
+                TextBox6.Text = lonactu1
                 TextBox7.Text = latactu1
 
             End If
