@@ -22,26 +22,21 @@ Partial Friend Class Aff
         Label24.Visible = False
         Label25.Visible = False
         Label26.Visible = False
-        Dim x, flg1, i As Object
+        Dim flg1, i As Object
         Dim serr As String
-        Dim iplname As String
-        Dim ipl, seco, mm, hh, res, index As Object
+        Dim ipl, seco, mm, hh, index As Object
         Dim loc() As Double
         Dim ascmc() As Double
         Dim hcusps() As Double
-        Dim hsys, utc As Object
-        Dim jsd1 As String
+        Dim j, illegal As Object
         Dim tim As Object
-        Dim GinA As Object
-        Dim sig1 As Object
-        Dim jul2latc As Object
-        Dim gjd2u As Object
-        Dim ddd As Object
-        Dim aaa As Object
-        Dim grej10 As Object
+        Dim isign As Object
+        Dim cle As Object
+        Dim ligne As Object
+        Dim jd_ut As Object
+        Dim degre As Object
+        Dim signe As Object
         Dim gcal As Byte
-        Dim ckc As orient
-        Dim myName As VB6.FixedLengthString
         ' Only elements 12 to 23 are hidden. Elements 0 to 11 stay visible for the twelve
         ' positions that Recapitulation fills.
         For i = 12 To 23
@@ -55,48 +50,26 @@ Partial Friend Class Aff
         ReDim loc(0 To 6)
         ReDim hcusps(0 To 13)
         ReDim ascmc(0 To 10)
-        myName = New VB6.FixedLengthString(16)
         gcal = AscW("g") 'use Greg.
         ' Decimal hours, for example 14h30 gives 14.5.
-        tim = ihour + (imin / CDbl(60))
-        grej10 = Len(myName.Value)
+        tim = ihour + (imin / 60)
         tjd_ut = swe_julday(iyear, imonth, iday, tim, SE_GREG_CAL)
         ' A nonzero result rejects an impossible date such as 30 February, and nothing else runs.
-        utc = swe_date_conversion(iyear, imonth, iday, tim, gcal, tjd_ut)
-        If utc <> 0 Then
+        illegal = swe_date_conversion(iyear, imonth, iday, tim, gcal, tjd_ut)
+        If illegal <> 0 Then
             MsgBox("Illegal Date")
         Else
-            gjd2u = tjd_ut
+            jd_ut = tjd_ut
 
-            ' Planets use gjd2u, while houses use this shifted tjd_ut. jsd1 shows "UT=" only when
-            ' the two differ.
-            tjd_ut = gjd2u - swe_deltat(gjd2u)
+            ' Planets use jd_ut, while houses use this shifted tjd_ut.
+            tjd_ut = jd_ut - swe_deltat(jd_ut)
 
-            x = tjd_ut - 2415018.5
-            If x < 0 Then
-                x = x
-            End If
-
-            If tjd_ut = gjd2u Then
-                jsd1 = ""
-            Else
-                jsd1 = "  UT=" & VB6.Format(tjd_ut)
-            End If
             i = 0
             For ipl = 0 To 13
                 flg1 = 258
-                ' The native call writes into these buffers, so they must be allocated before it
-                ' runs.
+                ' The native call writes into this buffer, so it must be allocated before it runs.
                 serr = New String(vbNullChar, 255)
-                iplname = New String(vbNullChar, 20)
-                res = swe_calc(gjd2u, ipl, flg1, loc(0), serr)
-                serr = set_strlen(serr)
-
-                swe_get_planet_name(ipl, iplname)
-
-                iplname = set_strlen(iplname)
-
-                iplname = Strings.Left(iplname, 10)
+                swe_calc(jd_ut, ipl, flg1, loc(0), serr)
 
                 ' Bodies 10 and 12 are skipped, so the 14 bodies 0 to 13 fill slots 1 to 12 of
                 ' pospla and recap.
@@ -131,7 +104,7 @@ Partial Friend Class Aff
                 End If
             Next ipl
 
-            res = swe_houses_ex(tjd_ut, flg1, lat, lon, 80, hcusps(0), ascmc(0))
+            swe_houses_ex(tjd_ut, flg1, lat, lon, 80, hcusps(0), ascmc(0))
             For i = 1 To 12
                 hh = Val(Strings.Left(Outdeg3(hcusps(i)), 3))
                 mm = Val(Mid(Outdeg3(hcusps(i)), 5, 2))
@@ -161,30 +134,30 @@ Partial Friend Class Aff
             ' Records up to two houses whose cusp sign matches a body's sign. "0" means no match,
             ' and any later match overwrites slot 2.
             For i = 1 To 10
-                For hsys = 1 To 12
+                For j = 1 To 12
                     ' Bodies 3 and 4 also match a second sign, stored in slots 3 and 4.
                     If i = 3 Or i = 4 Then
-                        If plansign(i, 1) = maitrisenl(hsys) Then
+                        If plansign(i, 1) = maitrisenl(j) Then
                             If maitrenl(i, 1) = "0" Then
-                                maitrenl(i, 1) = Trim(Str(hsys))
+                                maitrenl(i, 1) = Trim(Str(j))
                             Else
-                                maitrenl(i, 2) = Trim(Str(hsys))
+                                maitrenl(i, 2) = Trim(Str(j))
                             End If
                         End If
 
-                        If plansign(i, 2) = maitrisenl(hsys) Then
+                        If plansign(i, 2) = maitrisenl(j) Then
                             If maitrenl(i, 3) = "0" Then
-                                maitrenl(i, 3) = Trim(Str(hsys))
+                                maitrenl(i, 3) = Trim(Str(j))
                             Else
-                                maitrenl(i, 4) = Trim(Str(hsys))
+                                maitrenl(i, 4) = Trim(Str(j))
                             End If
                         End If
                     Else
-                        If plansign(i, 1) = maitrisenl(hsys) Then
+                        If plansign(i, 1) = maitrisenl(j) Then
                             If maitrenl(i, 1) <> "0" Then
-                                maitrenl(i, 2) = Trim(Str(hsys))
+                                maitrenl(i, 2) = Trim(Str(j))
                             Else
-                                maitrenl(i, 1) = Trim(Str(hsys))
+                                maitrenl(i, 1) = Trim(Str(j))
                             End If
                         End If
 
@@ -196,25 +169,25 @@ Partial Friend Class Aff
             TextBox1.Text = "Planètes" & vbNewLine
 
             For i = 1 To 12
-                ddd = Strings.Left(recap(i), 2)
+                degre = Strings.Left(recap(i), 2)
                 ' Drops a leading zero so "05" builds the key "5-3".
-                If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
-                aaa = Mid(recap(i), 3, 3)
-                ' If no sign matches, GinA keeps its previous value.
-                For hsys = 1 To 12
-                    If aaa = sign(hsys) Then
-                        GinA = hsys
+                If Strings.Left(degre, 1) = "0" Then degre = Strings.Right(degre, 1)
+                signe = Mid(recap(i), 3, 3)
+                ' If no sign matches, isign keeps its previous value.
+                For j = 1 To 12
+                    If signe = sign(j) Then
+                        isign = j
                     End If
                 Next
-                sig1 = ddd & "-" & Trim(Str(GinA))
+                cle = degre & "-" & Trim(Str(isign))
                 ' The file is reopened and scanned from the top for every entry. A key line is
                 ' followed by its text, and when no key matches nothing is added.
                 FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
                 Do While Not EOF(2)
-                    jul2latc = LineInput(2)
-                    If jul2latc = sig1 Then
-                        jul2latc = LineInput(2)
-                        TextBox1.Text = CStr(TextBox1.Text) & Str(i) & " " & ddd & "." & aaa & " = " & jul2latc & Chr(13) & Chr(10)
+                    ligne = LineInput(2)
+                    If ligne = cle Then
+                        ligne = LineInput(2)
+                        TextBox1.Text = TextBox1.Text & Str(i) & " " & degre & "." & signe & " = " & ligne & Chr(13) & Chr(10)
                         Exit Do
                     End If
                 Loop
@@ -222,21 +195,21 @@ Partial Friend Class Aff
             Next i
             TextBox1.Text = TextBox1.Text & "Maisons" & vbNewLine
             For i = 1 To 12
-                ddd = Strings.Left(recap1(i), 2)
-                If Strings.Left(CStr(ddd), 1) = "0" Then ddd = Strings.Right(CStr(ddd), 1)
-                aaa = Mid(recap1(i), 3, 3)
-                For hsys = 1 To 12
-                    If aaa = sign(hsys) Then
-                        GinA = hsys
+                degre = Strings.Left(recap1(i), 2)
+                If Strings.Left(degre, 1) = "0" Then degre = Strings.Right(degre, 1)
+                signe = Mid(recap1(i), 3, 3)
+                For j = 1 To 12
+                    If signe = sign(j) Then
+                        isign = j
                     End If
                 Next
-                sig1 = ddd & "-" & Trim(Str(GinA))
+                cle = degre & "-" & Trim(Str(isign))
                 FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
                 Do While Not EOF(2)
-                    jul2latc = LineInput(2)
-                    If jul2latc = sig1 Then
-                        jul2latc = LineInput(2)
-                        TextBox1.Text = CStr(TextBox1.Text) & Str(i) & " " & ddd & "." & aaa & "=" & jul2latc & Chr(13) & Chr(10)
+                    ligne = LineInput(2)
+                    If ligne = cle Then
+                        ligne = LineInput(2)
+                        TextBox1.Text = TextBox1.Text & Str(i) & " " & degre & "." & signe & "=" & ligne & Chr(13) & Chr(10)
                         Exit Do
                     End If
                 Loop
