@@ -1,6 +1,5 @@
 Imports System.Math
 Imports VB = Microsoft.VisualBasic
-Imports Microsoft.VisualBasic.Compatibility
 
 Partial Friend Class Aff
 	Inherits System.Windows.Forms.Form
@@ -14,120 +13,97 @@ Partial Friend Class Aff
 		iday = Val(VB.Left(DtB, 2))
 		imonth = Val(Mid(DtB, 4, 2))
 		iyear = Val(VB.Right(DtB, 4))
-		Dim x12(6) As Double
-		Dim buf As New VB6.FixedLengthString(16)
-		Dim t_o As Byte
-		t_o = Asc("g")
-		Dim x1(13) As Double
-		Dim x2(10) As Double
-		Dim p2 As String
+		Dim xx(6) As Double
+		Dim gcal As Byte
+		gcal = Asc("g")
 		Dim serr As String
-		Dim p2L
-		Dim jhe
-		Dim jheL
-		Dim jfr
-		Dim jfrL
-		Dim zut
-		zut = ihour + imin / 60
-		jfrL = VB.Len(buf.Value)
-		Dim t_oL12
+		Dim illegal
+		Dim jd_ut
+		Dim tim
+		tim = ihour + imin / 60
+		Dim iflag
 		' normal:
-		tjd_ut = swe_julday(iyear, imonth, iday, CDbl(zut), SE_GREG_CAL)
-		jheL = swe_date_conversion(iyear, imonth, iday, CDbl(zut), t_o, tjd_ut)
-		If jheL <> 0 Then
+		tjd_ut = swe_julday(iyear, imonth, iday, tim, SE_GREG_CAL)
+		illegal = swe_date_conversion(iyear, imonth, iday, tim, gcal, tjd_ut)
+		If illegal <> 0 Then
 			MsgBox("Illegal Date", MsgBoxStyle.OkOnly, Nothing)
 			Exit Sub
 		End If
-		jfr = tjd_ut
-		tjd_ut = tjd_ut - swe_deltat(CDbl(jfr))
-		p2L = tjd_ut - 2415018.5
-		If p2L < 0 Then
-			p2L = p2L
-		End If
-		Dim zjul As String
-		If tjd_ut = jfr Then
-			zjul = ""
-		Else
-			zjul = "  UT=" & VB6.Format(tjd_ut, "")
-		End If
+		jd_ut = tjd_ut
+		tjd_ut = tjd_ut - swe_deltat(jd_ut)
 		Dim p
 		Dim itr
 		itr = 0
-		Dim drob
-		Dim iint
-		Dim secs
-		Dim wb As String
+		Dim hh
+		Dim mm
+		Dim seco
+		Dim signe As String
 		Dim findIt
-		Dim er
+		Dim j
 		For p = 0 To 13
-			t_oL12 = 258
+			iflag = 258
 			serr = New String(vbNullChar, 255)
-			p2 = New String(vbNullChar, 20)
-			jhe = swe_calc(CDbl(jfr), p, t_oL12, x12(0), serr)
-			serr = set_strlen(serr)
-			swe_get_planet_name(p, p2)
-			p2 = set_strlen(p2)
-			p2 = VB.Left(p2, 10)
+			swe_calc(jd_ut, p, iflag, xx(0), serr)
 			' Bodies 10 and 12 are skipped without advancing itr, so recap entries are numbered by
 			' the bodies kept.
 			If p = 10 Or p = 12 Then GoTo nextp
 			itr = itr + 1
-			drob = Val(VB.Left(Outdeg3(x12(0)), 3))
-			iint = Val(Mid(Outdeg3(x12(0)), 5, 2))
-			secs = Val(Mid(Outdeg3(x12(0)), 8, 2))
+			hh = Val(VB.Left(Outdeg3(xx(0)), 3))
+			mm = Val(Mid(Outdeg3(xx(0)), 5, 2))
+			seco = Val(Mid(Outdeg3(xx(0)), 8, 2))
 			' Rounding to the nearest minute can carry into the degree, e.g. 29°59'45" becomes
 			' 30°00', which is sign 2 at 0°.
-			If secs > 30 Then iint = iint + 1
-			If iint >= 60 Then
-				drob = drob + 1
-				iint = iint - 60
+			If seco > 30 Then mm = mm + 1
+			If mm >= 60 Then
+				hh = hh + 1
+				mm = mm - 60
 			End If
-			If drob >= 360 Then drob = drob - 360
-			Dim qu
-			qu = 1
-			' Example: 95° gives qu 4 and drob 5.
-			Do While drob >= 30
-				drob = drob - 30
-				qu = qu + 1
+			If hh >= 360 Then hh = hh - 360
+			Dim index
+			index = 1
+			' Example: 95° gives index 4 and hh 5.
+			Do While hh >= 30
+				hh = hh - 30
+				index = index + 1
 			Loop
 			If itr = 2 Then
 			Else
 				' recap holds the degree in its first two characters, the sign in characters 3 to
 				' 5 and the minutes in its last two. Sign 1 counts as 13, so stepping back from
 				' sign 1 into sign 12 still matches.
-				If drob >= 25 And Val(VB.Left(recap(itr), 2)) <= 5 Then
-					wb = Mid(recap(itr), 3, 3)
+				If hh >= 25 And Val(VB.Left(recap(itr), 2)) <= 5 Then
+					signe = Mid(recap(itr), 3, 3)
 					findIt = 0
-					For er = 1 To 12
-						If sign(er) = wb Then findIt = er
+					For j = 1 To 12
+						If sign(j) = signe Then findIt = j
 					Next
 					If findIt = 1 Then findIt = 13
-					If findIt - 1 = qu Then
+					If findIt - 1 = index Then
 						recap(itr) = recap(itr) & "r"
 						GoTo nextp
 					End If
 				End If
-				If drob <= 25 And Val(VB.Left(recap(itr), 2)) >= 5 Then
-					wb = Mid(recap(itr), 3, 3)
+				If hh <= 25 And Val(VB.Left(recap(itr), 2)) >= 5 Then
+					signe = Mid(recap(itr), 3, 3)
 					findIt = 0
-					For er = 1 To 12
-						If sign(er) = wb Then findIt = er
+					For j = 1 To 12
+						If sign(j) = signe Then findIt = j
 					Next
 					If findIt = 1 Then findIt = 13
-					If findIt - 1 = qu Then
+					If findIt - 1 = index Then
 						recap(itr) = recap(itr) & "r"
 						GoTo nextp
 					End If
 				End If
-				If iint < Val(VB.Right(recap(itr), 2)) And drob = Val(VB.Left(recap(itr), 2)) Then
+				If mm < Val(VB.Right(recap(itr), 2)) And hh = Val(VB.Left(recap(itr), 2)) Then
 					recap(itr) = recap(itr) & "r"
-				ElseIf drob < Val(VB.Left(recap(itr), 2)) Then
-					wb = Mid(recap(itr), 3, 3)
+				ElseIf hh < Val(VB.Left(recap(itr), 2)) Then
+					signe = Mid(recap(itr), 3, 3)
 					findIt = 0
-					For er = 1 To 12
-						If sign(er) = wb Then findIt = er
+					For j = 1 To 12
+						If sign(j) = signe Then findIt = j
 					Next
-					If findIt = qu Then
+					If findIt = index Then
 						recap(itr) = recap(itr) & "r"
 					End If
 				End If
@@ -148,9 +124,9 @@ nextp:
 	Sub retrogradeRs()
 		Dim DtB As String
 		DtB = CStr(DateAdd(DateInterval.Day, 1, CDate(affdate)))
-		Dim x12(6) As Double
+		Dim xx(6) As Double
 		Dim serr As String
-		Dim p, itr, nxt, drob, iint, qu, findIt, prev, deg
+		Dim p, itr, nxt, hh, mm, index, findIt, prev, deg
 		tjd_ut = swe_julday(Val(VB.Right(DtB, 4)), Val(Mid(DtB, 4, 2)), Val(VB.Left(DtB, 2)), 0, SE_GREG_CAL)
 		itr = 0
 		For p = 0 To 13
@@ -158,17 +134,17 @@ nextp:
 			itr = itr + 1
 			If itr = 2 Then Continue For
 			serr = New String(vbNullChar, 255)
-			swe_calc(tjd_ut, p, 258, x12(0), serr)
-			' The next day's position, rounded as recap2 is: degree in the sign, sign qu, minutes.
-			nxt = recapdeg(x12(0))
-			drob = Val(VB.Left(nxt, 2))
-			iint = Val(Mid(nxt, 6, 2))
-			qu = Array.IndexOf(sign, Mid(nxt, 3, 3))
+			swe_calc(tjd_ut, p, 258, xx(0), serr)
+			' The next day's position, rounded as recap2 is: degree in the sign, sign index, minutes.
+			nxt = recapdeg(xx(0))
+			hh = Val(VB.Left(nxt, 2))
+			mm = Val(Mid(nxt, 6, 2))
+			index = Array.IndexOf(sign, Mid(nxt, 3, 3))
 			findIt = Array.IndexOf(sign, Mid(recap2(itr), 3, 3))
 			' The sign before sign 1 is sign 12.
 			prev = IIf(findIt = 1, 12, findIt - 1)
 			deg = Val(VB.Left(recap2(itr), 2))
-			If (drob >= 25 And deg <= 5 Or drob <= 25 And deg >= 5) And prev = qu Or iint < Val(VB.Right(recap2(itr), 2)) And drob = deg Or drob < deg And findIt = qu Then
+			If (hh >= 25 And deg <= 5 Or hh <= 25 And deg >= 5) And prev = index Or mm < Val(VB.Right(recap2(itr), 2)) And hh = deg Or hh < deg And findIt = index Then
 				recap2(itr) = recap2(itr) & "r"
 			End If
 		Next p
