@@ -18,54 +18,31 @@ Partial Class Aff
         Label65.Visible = True
         Label65.Text = "Aspects de La R.S. " & ars & "-" & ars + 1
 
-        Dim i, opposant, I2
-        Dim serr2 As String, affdate2 As String
-        Dim sd1, sde, oppo, cd, nsign
-        Dim serr, hstr As String
-        Dim ar, back, reste, prorata, difsol1, difsol, sol1, solay, diff3, diff2, sol, diff, ta, mo, so, ret
-        Dim z, psname As String
+        Dim i, isign, j
+        Dim affdate2 As String
+        Dim nsign
+        Dim back, reste, prorata, difsol1, difsol, sol1, solay, diff3, diff2, sol, diff, ta, mo, so
+        Dim serr As String
         Dim iflag, ip, d
-        Dim cx2 As String
-        Dim jd1900, jd_ut, hlen, hou
+        Dim jd_ut, hou
         Dim yearrs, monthrs As Short
         Dim dayrs As Short = iday
         monthrs = imonth
         yearrs = ars
-        Dim sav1, sav2, sav3, serr21
+        Dim degre, signe, cle, ligne
         Dim xx(6) As Double, xp(13) As Double, xh(10) As Double
-        Dim hsys As Byte
-        Dim sens As orient
-        Const strflen = 16
-        Dim strsys As New VB6.FixedLengthString(strflen)
 
-        hsys = Asc("g")
         hou = 0.0#
-        hlen = Len(strsys.Value)
         tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
         jd_ut = tjd_ut
         tjd_ut = jd_ut - swe_deltat(jd_ut)
-        jd1900 = tjd_ut - 2415018.5
-        If jd1900 < 0 Then jd1900 = jd1900
-        If tjd_ut = jd_ut Then
-            cx2 = ""
-        Else
-            cx2 = "  UT=" & VB6.Format(tjd_ut)
-        End If
 
-        d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), 255)
-        z = New String(Chr(0), 20)
+        serr = New String(Chr(0), 255)
         ' swe_calc writes six doubles starting at xx(0). Only xx(0), the ecliptic longitude, is
         ' read afterwards.
-        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-
-        psname = set_strlen(psname)
-        swe_get_planet_name(ip, z)
-        z = set_strlen(z)
-        z = Strings.Left(z, 10)
-
+        swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
         mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -87,32 +64,15 @@ Partial Class Aff
             monthrs = Val(Mid(affdate2, 4, 2))
             yearrs = Val(Strings.Right(affdate2, 4))
 
-            hsys = Asc("g")
             hou = 0.0#
-            hlen = Len(strsys.Value)
             tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
             jd_ut = tjd_ut
             tjd_ut = jd_ut - swe_deltat(jd_ut)
-            jd1900 = tjd_ut - 2415018.5
-            If jd1900 < 0 Then jd1900 = jd1900
-            If tjd_ut = jd_ut Then
-                cx2 = ""
-            Else
-                cx2 = "  UT=" & VB6.Format(tjd_ut)
-            End If
 
-            d = 0
             ip = 0 'sun
             iflag = 258
-            psname = New String(Chr(0), 255)
-            z = New String(Chr(0), 20)
-            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-
-            psname = set_strlen(psname)
-            swe_get_planet_name(ip, z)
-            z = set_strlen(z)
-            z = Strings.Left(z, 10)
-
+            serr = New String(Chr(0), 255)
+            swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
             so = Val(Strings.Left(Outdeg3(xx(0)), 3))
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -140,32 +100,15 @@ Partial Class Aff
             monthrs = Val(Mid(affdate2, 4, 2))
             yearrs = Val(Strings.Right(affdate2, 4))
 
-            hsys = Asc("g")
             hou = 0.0#
-            hlen = Len(strsys.Value)
             tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
             jd_ut = tjd_ut
             tjd_ut = jd_ut - swe_deltat(jd_ut)
-            jd1900 = tjd_ut - 2415018.5
-            If jd1900 < 0 Then jd1900 = jd1900
-            If tjd_ut = jd_ut Then
-                cx2 = ""
-            Else
-                cx2 = "  UT=" & VB6.Format(tjd_ut)
-            End If
 
-            d = 0
             ip = 0 'sun
             iflag = 258
-            psname = New String(Chr(0), 255)
-            z = New String(Chr(0), 20)
-            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-
-            psname = set_strlen(psname)
-            swe_get_planet_name(ip, z)
-            z = set_strlen(z)
-            z = Strings.Left(z, 10)
-
+            serr = New String(Chr(0), 255)
+            swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
             so = Val(Strings.Left(Outdeg3(xx(0)), 3))
             mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -191,31 +134,15 @@ Partial Class Aff
 
         affdate = affdate2
 
-        hsys = Asc("g")
         hou = 0.0#
-        hlen = Len(strsys.Value)
         tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
         jd_ut = tjd_ut
         tjd_ut = jd_ut - swe_deltat(jd_ut)
-        jd1900 = tjd_ut - 2415018.5
-        If jd1900 < 0 Then jd1900 = jd1900
-        If tjd_ut = jd_ut Then
-            cx2 = ""
-        Else
-            cx2 = "  UT=" & VB6.Format(tjd_ut)
-        End If
 
-        d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), 255)
-        z = New String(Chr(0), 20)
-        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-        psname = set_strlen(psname)
-        swe_get_planet_name(ip, z)
-        z = set_strlen(z)
-        z = Strings.Left(z, 10)
-
+        serr = New String(Chr(0), 255)
+        swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
         mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -230,30 +157,15 @@ Partial Class Aff
         monthrs = Val(Mid(datersplus, 4, 2))
         yearrs = Val(Strings.Right(datersplus, 4))
 
-        hsys = Asc("g")
         hou = 0.0#
-        hlen = Len(strsys.Value)
         tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
         jd_ut = tjd_ut
         tjd_ut = jd_ut - swe_deltat(jd_ut)
-        jd1900 = tjd_ut - 2415018.5
-        If jd1900 < 0 Then jd1900 = jd1900
-        If tjd_ut = jd_ut Then
-            cx2 = ""
-        Else
-            cx2 = "  UT=" & VB6.Format(tjd_ut)
-        End If
 
-        d = 0
         ip = 0 'sun
         iflag = 258
-        psname = New String(Chr(0), 255)
-        z = New String(Chr(0), 20)
-        ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-        psname = set_strlen(psname)
-        swe_get_planet_name(ip, z)
-        z = set_strlen(z)
-        z = Strings.Left(z, 10)
+        serr = New String(Chr(0), 255)
+        swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
         so = Val(Strings.Left(Outdeg3(xx(0)), 3))
         mo = (Val(Mid(Outdeg3(xx(0)), 5, 2))) / 60
@@ -279,46 +191,21 @@ Partial Class Aff
         dayrs = Val(Strings.Left(affdate2, 2))
         monthrs = Val(Mid(affdate2, 4, 2))
         yearrs = Val(Strings.Right(affdate2, 4))
-        hsys = Asc("g")
 aa:
 
-        ' back × 60 / 100 turns hundredths of an hour into minutes for the hh:mm text. For
-        ' example, back 50 gives 30 minutes.
-        ar = diff1 + back * 60 / 10000 : ar = Int(ar * 100) : hstr = Str(ar / 100)
-
-        For i = 1 To Len(hstr)
-            serr = Mid(hstr, i, 1)
-            If serr = "." Then serr2 = VB6.Format(Strings.Left(hstr, i - 1), "00") & ":" & VB6.Format(Strings.Right(hstr, Len(hstr) - i), "00")
-        Next i
-        ' When the hour is 0, Str gives no digit before the point, so the text starts " :" and
-        ' needs a leading "00".
-        If Strings.Left(serr2, 2) = " :" Then serr2 = "00" & serr2
         hou = diff1 + back / 100
 
-        hlen = Len(strsys.Value)
         tjd_ut = swe_julday(yearrs, monthrs, dayrs, hou, SE_GREG_CAL)
         jd_ut = tjd_ut
         tjd_ut = jd_ut - swe_deltat(jd_ut)
-        jd1900 = tjd_ut - 2415018.5
-        If jd1900 < 0 Then jd1900 = jd1900
-        If tjd_ut = jd_ut Then
-            cx2 = ""
-        Else
-            cx2 = "  UT=" & VB6.Format(tjd_ut)
-        End If
 
         ' d restarts at 0 on every pass through aa, so recap2 is refilled from index 1.
         d = 0
         For ip = 0 To 13
             iflag = 258
 
-            psname = New String(Chr(0), 255)
-            z = New String(Chr(0), 20)
-            ret = swe_calc(jd_ut, ip, iflag, xx(0), psname)
-            psname = set_strlen(psname)
-            swe_get_planet_name(ip, z)
-            z = set_strlen(z)
-            z = Strings.Left(z, 10)
+            serr = New String(Chr(0), 255)
+            swe_calc(jd_ut, ip, iflag, xx(0), serr)
 
             ' These two bodies are skipped without advancing d, so recap2 stays packed with no
             ' gaps.
@@ -341,13 +228,13 @@ aa:
             nsign = 1
             Do While so >= 30 : so -= 30 : nsign += 1 : Loop
 
-            recap2(d) = VB6.Format(so, "00") & sign(CInt(nsign)) & VB6.Format(mo, "00")
+            recap2(d) = VB6.Format(so, "00") & sign(nsign) & VB6.Format(mo, "00")
 
 sd:     Next ip
 
 
         ' Placidus cusps ('P') are requested. The cusps are read from index 1 onward.
-        ret = swe_houses_ex(tjd_ut, iflag, latactu, lonactu, Asc("P"), xp(0), xh(0))
+        swe_houses_ex(tjd_ut, iflag, latactu, lonactu, Asc("P"), xp(0), xh(0))
 
         For i = 1 To 12
 
@@ -362,7 +249,7 @@ sd:     Next ip
                 so -= 30 : nsign += 1
             Loop
 
-            recap3(i) = VB6.Format(so, "00") & sign(CInt(nsign)) & VB6.Format(mo, "00")
+            recap3(i) = VB6.Format(so, "00") & sign(nsign) & VB6.Format(mo, "00")
             maitrisetr(i) = nsign
 
 
@@ -376,27 +263,27 @@ sd:     Next ip
         ' example "5-3". The line after the matching key holds the meaning. If no key matches, the
         ' row is left out.
         For d = 1 To 12
-            sav1 = Strings.Left(recap2(d), 2)
-            If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
-            sav2 = Mid(recap2(d), 3, 3)
+            degre = Strings.Left(recap2(d), 2)
+            If Strings.Left(degre, 1) = "0" Then degre = Strings.Right(degre, 1)
+            signe = Mid(recap2(d), 3, 3)
 
 
-            For I2 = 1 To 12
-                If sav2 = sign(I2) Then
-                    opposant = I2
+            For j = 1 To 12
+                If signe = sign(j) Then
+                    isign = j
                 End If
-            Next I2
+            Next j
 
-            sav3 = sav1 & "-" & Trim(Str(opposant))
+            cle = degre & "-" & Trim(Str(isign))
 
             ' File number 2 is reused for each row, so it must be closed before the next row opens
             ' it again.
             FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
             Do While Not EOF(2)
-                serr21 = LineInput(2)
-                If serr21 = sav3 Then
-                    serr21 = LineInput(2)
-                    TextBox1.Text = TextBox1.Text & Str(d) & " " & sav1 & "." & sav2 & " = " & serr21 & Chr(13) & Chr(10)
+                ligne = LineInput(2)
+                If ligne = cle Then
+                    ligne = LineInput(2)
+                    TextBox1.Text = TextBox1.Text & Str(d) & " " & degre & "." & signe & " = " & ligne & Chr(13) & Chr(10)
 
 
                     Exit Do
@@ -408,25 +295,25 @@ sd:     Next ip
 
         TextBox1.Text = TextBox1.Text & "Maisons" + Chr(13) & Chr(10)
         For d = 1 To 12
-            sav1 = Strings.Left(recap3(d), 2)
-            If Strings.Left(sav1, 1) = "0" Then sav1 = Strings.Right(sav1, 1)
-            sav2 = Mid(recap3(d), 3, 3)
+            degre = Strings.Left(recap3(d), 2)
+            If Strings.Left(degre, 1) = "0" Then degre = Strings.Right(degre, 1)
+            signe = Mid(recap3(d), 3, 3)
 
 
-            For I2 = 1 To 12
-                If sav2 = sign(I2) Then
-                    opposant = I2
+            For j = 1 To 12
+                If signe = sign(j) Then
+                    isign = j
                 End If
-            Next I2
+            Next j
 
-            sav3 = sav1 & "-" & Trim(Str(opposant))
+            cle = degre & "-" & Trim(Str(isign))
 
             FileOpen(2, "c:\U-Land\Ressources\Interpretation\Degres.txt", OpenMode.Input)
             Do While Not EOF(2)
-                serr21 = LineInput(2)
-                If serr21 = sav3 Then
-                    serr21 = LineInput(2)
-                    TextBox1.Text = TextBox1.Text & Str(d) & " " & sav1 & "." & sav2 & "=" & serr21 & Chr(13) & Chr(10)
+                ligne = LineInput(2)
+                If ligne = cle Then
+                    ligne = LineInput(2)
+                    TextBox1.Text = TextBox1.Text & Str(d) & " " & degre & "." & signe & "=" & ligne & Chr(13) & Chr(10)
 
 
                     Exit Do
