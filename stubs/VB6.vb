@@ -38,23 +38,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         End Sub
     End Class
 
-    ''' <summary>
-    ''' A VB6 String * n: its value always holds n characters, spaces until something is written.
-    ''' </summary>
-    Public Class FixedLengthString
-        Private ReadOnly m_Value As String
-
-        Public Sub New(ByVal MaxChars As Integer)
-            m_Value = New String(" "c, MaxChars)
-        End Sub
-
-        Public ReadOnly Property Value() As String
-            Get
-                Return m_Value
-            End Get
-        End Property
-    End Class
-
     Public Module Support
         ''' <summary>
         ''' VB6 Format: like Strings.Format, but a numeric string is formatted as the number it holds,
