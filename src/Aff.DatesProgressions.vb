@@ -4,7 +4,7 @@ Partial Friend Class Aff
 
     Public Sub recherchedatesprog()
         ' Declared without types, so these are Object and the arithmetic is late-bound.
-        Dim i, m, n, o, p, r, s, t, u, e, b, c
+        Dim i, m, n, o, s, t, e, b, c
         ' Every hit below is appended, so the panels must be emptied first.
         TextProg.Text = "" : TextProg1.Text = "" : TextProg2.Text = "" : TextProg3.Text = "" : TextProg4.Text = ""
         For t = 1 To 12

@@ -155,11 +155,9 @@ BI2:
 
         ' OpenMode.Output replaces the whole file on each save.
         FileOpen(2, fichier, OpenMode.Output)
-        Dim st As String
-        st = Text1.Text
         ' WriteLine writes the text as a quoted field, so it has to be read back with Input rather
         ' than LineInput.
-        WriteLine(2, st)
+        WriteLine(2, Text1.Text)
         FileClose(2)
 
         EnregTxt.Enabled = False
